@@ -1,0 +1,66 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents BackgroundWorker1 As System.ComponentModel.BackgroundWorker
+    Friend WithEvents PageSetupDialog1 As System.Windows.Forms.PageSetupDialog
+    Friend WithEvents SimTimer As System.Windows.Forms.Timer
+    Friend WithEvents MemoryTimer As System.Windows.Forms.Timer
+    Friend WithEvents checkMarginTimer As System.Windows.Forms.Timer
+    Friend WithEvents Call總點數Timer As System.Windows.Forms.Timer
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents LocalTimeLabel As System.Windows.Forms.Label
+    Friend WithEvents ServerTimeLabel As System.Windows.Forms.Label
+    Friend WithEvents SimpleLogRichTextBox As System.Windows.Forms.RichTextBox
+    Friend WithEvents CallPointLabel As System.Windows.Forms.Label
+    Friend WithEvents PutPointLabel As System.Windows.Forms.Label
+    Friend WithEvents CallDeltaLabel As System.Windows.Forms.Label
+    Friend WithEvents PutDeltaLabel As System.Windows.Forms.Label
+    Friend WithEvents TotalPointLabel As System.Windows.Forms.Label
+    Friend WithEvents TotalDeltaLabel As System.Windows.Forms.Label
+    Friend WithEvents CallRatioLabel As System.Windows.Forms.Label
+    Friend WithEvents FutOILabel As System.Windows.Forms.Label
+    Friend WithEvents CostsLabel As System.Windows.Forms.Label
+    Friend WithEvents TimeValueLabel As System.Windows.Forms.Label
+    Friend WithEvents DepositLabel As System.Windows.Forms.Label
+    Friend WithEvents MaintanceRateLabel As System.Windows.Forms.Label
+    Friend WithEvents StartMarginLabel As System.Windows.Forms.Label
+    Friend WithEvents ProfitRateLabel As System.Windows.Forms.Label
+    Friend WithEvents ProfitLabel As System.Windows.Forms.Label
+    Friend WithEvents IndexLabel As System.Windows.Forms.Label
+    Friend WithEvents MarketValueLabel As System.Windows.Forms.Label
+    Friend WithEvents AvailabelMarginLabel As System.Windows.Forms.Label
+    Friend WithEvents TXLabel As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents 執行組單周期ComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents 執行重組Button As System.Windows.Forms.Button
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents ShortCallQtyTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ShortPutQtyTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents LongCallQtyTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents LongPutQtyTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents CallQtyTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents PutQtyTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents EndDateLabel As System.Windows.Forms.Label
+    Friend WithEvents LeftDayLabel As System.Windows.Forms.Label
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents HandPutSymbolComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents HandOrderButton As System.Windows.Forms.Button
+    Friend WithEvents HandQtyNumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents HandFlagComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents HandRIFComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents HandCallSymbolComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents HandCPComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents HandBSComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+
+End Class

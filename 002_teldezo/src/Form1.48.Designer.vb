@@ -1,0 +1,67 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents 加碼策略A值TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Label204 As System.Windows.Forms.Label
+    Friend WithEvents Label205 As System.Windows.Forms.Label
+    Friend WithEvents Label206 As System.Windows.Forms.Label
+    Friend WithEvents 加碼策略振幅NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label207 As System.Windows.Forms.Label
+    Friend WithEvents 加碼策略總開關CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents 加碼策略ApplyButton As System.Windows.Forms.Button
+    Friend WithEvents 加碼策略LoadButton As System.Windows.Forms.Button
+    Friend WithEvents 加碼策略SaveButton As System.Windows.Forms.Button
+    Friend WithEvents 加碼策略狀態備註10TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 加碼策略已跑次數10NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents 加碼策略倒數計時10NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents 加碼策略保證金10NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents 加碼策略次數10NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents 加碼策略間隔秒10NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents 加碼策略口數10NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents 加碼策略價位10ComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents 加碼策略買賣10ComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents 加碼策略檔位10ComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents 加碼策略買賣權10ComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents 加碼策略狀態備註9TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 加碼策略已跑次數9NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents 加碼策略倒數計時9NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents 加碼策略保證金9NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents 加碼策略次數9NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents 加碼策略間隔秒9NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents 加碼策略口數9NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents 加碼策略價位9ComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents 加碼策略買賣9ComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents 加碼策略檔位9ComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents 加碼策略買賣權9ComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents 加碼策略狀態備註8TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 加碼策略已跑次數8NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents 加碼策略倒數計時8NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents 加碼策略保證金8NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents 加碼策略次數8NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents 加碼策略間隔秒8NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents 加碼策略口數8NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents 加碼策略價位8ComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents 加碼策略買賣8ComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents 加碼策略檔位8ComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents 加碼策略買賣權8ComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents 加碼策略狀態備註7TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 加碼策略已跑次數7NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents 加碼策略倒數計時7NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents 加碼策略保證金7NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents 加碼策略次數7NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents 加碼策略間隔秒7NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents 加碼策略口數7NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents 加碼策略價位7ComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents 加碼策略買賣7ComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents 加碼策略檔位7ComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents 加碼策略買賣權7ComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents 加碼策略狀態備註6TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 加碼策略已跑次數6NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents 加碼策略倒數計時6NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents 加碼策略保證金6NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents 加碼策略次數6NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents 加碼策略間隔秒6NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents 加碼策略口數6NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents 加碼策略價位6ComboBox As System.Windows.Forms.ComboBox
+
+End Class
