@@ -86,7 +86,7 @@ namespace Smart
                 if (!BrokerData.Serves(host))
                 {
                     connected = false;
-                    RaiseStatus(COM_STATUS.CONNECT_FAIL, "無法連線,主機不存在");
+                    RaiseStatus(COM_STATUS.CONNECT_FAIL, "無法連線,不提供此主機的服務");
                     return;
                 }
                 connected = true;
@@ -240,12 +240,16 @@ namespace Smart
 
         static readonly Lazy<List<Login>> logins = new Lazy<List<Login>>(Load);
 
-        /// <summary>The hosts this stand-in answers for; any other name fails to connect.</summary>
-        internal static readonly string[] Hosts = { "trade.example", "trade-test.example", "trade-server.example", "trade.broker.example" };
-
+        /// <summary>
+        /// The stand-in answers for every host name and for loopback; an empty host or any other IP
+        /// address is not served (it is never dialled either way).
+        /// </summary>
         internal static bool Serves(string host)
         {
-            return Hosts.Contains((host ?? "").Trim().ToLowerInvariant());
+            System.Net.IPAddress ip;
+            host = (host ?? "").Trim();
+            if (host.Length == 0) return false;
+            return !System.Net.IPAddress.TryParse(host, out ip) || System.Net.IPAddress.IsLoopback(ip);
         }
 
         internal static Login Find(string id)
