@@ -20,7 +20,7 @@ Partial Public Class Form1
     ''' comma-separated line. Each value ends with a comma, so 66 values give a trailing empty
     ''' element when the line is split. The order here must match the indexes read in Call總點數參數Load.
     ''' </summary>
-    Public Sub Call總點數參數Save(ByVal myname As String, ByVal save As Boolean)
+    Public Sub Call總點數參數Save(ByVal myname As String, Optional ByVal save As Boolean = False)
 
         ' The check runs before any field or file is touched, so a rejected range leaves both
         ' untouched. Equal a and b values pass.

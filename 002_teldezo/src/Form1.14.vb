@@ -6,7 +6,7 @@ Imports FileClassLibrary
 Partial Public Class Form1
 
 #Region "Put總點數管控_參數"
-    Public Sub Put總點數參數Save(myname As String, save As Boolean)
+    Public Sub Put總點數參數Save(myname As String, Optional save As Boolean = False)
         ' Checked before anything else, so a rejected range leaves both the fields and the files
         ' unchanged.
         If Put總點數智能aNumericUpDown.Value > Put總點數智能bNumericUpDown.Value Then

@@ -1,4 +1,5 @@
 Imports Telegram.Bot.Types
+Imports Color = System.Drawing.Color
 Imports HtmlAgilityPack
 Imports System.Security.Cryptography
 Imports Telegram.Bot

@@ -305,7 +305,7 @@ Partial Public Class Form1
     ''' The field order below is the file format. A reader must split on commas in exactly this
     ''' order. The string ends with a trailing comma, so splitting it yields one extra empty field.
     ''' </summary>
-    Public Sub 保證金回收2參數Save(ByVal myname As String, ByVal save As Boolean)
+    Public Sub 保證金回收2參數Save(ByVal myname As String, Optional ByVal save As Boolean = False)
 
         writeLog("保證金回收2參數Save  myname=" & myname & "  save=" & save, False)
 

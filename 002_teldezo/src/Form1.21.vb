@@ -15,7 +15,7 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
 
-    Public Sub CP比值平衡法參數Save(myname As String, save As Boolean)
+    Public Sub CP比值平衡法參數Save(myname As String, Optional save As Boolean = False)
         ' Each range is checked before anything is assigned or written, so a failed check leaves
         ' the fields and both files untouched.
         If CP比值平衡法不介於1下限NumericUpDown.Value > CP比值平衡法不介於1上限NumericUpDown.Value Then MsgBox("CP比值平衡法:項目1的上下限設定錯誤") : Exit Sub

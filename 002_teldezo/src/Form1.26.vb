@@ -12,7 +12,7 @@ Partial Public Class Form1
 
 #Region "雙買建倉"
 
-    Sub 雙買建倉參數Save(myname As String, save As Boolean)
+    Sub 雙買建倉參數Save(myname As String, Optional save As Boolean = False)
         writeLog("雙買建倉參數Save  myname=" & myname & "  save=" & save, False)
 
         ' One line of 36 comma-separated values, each followed by a comma. Load reads them by

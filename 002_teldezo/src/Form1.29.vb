@@ -27,7 +27,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' 穩步清倉參數Save
     ''' </summary>
-    Sub 穩步清倉參數Save(myname As String, save As Boolean)
+    Sub 穩步清倉參數Save(myname As String, Optional save As Boolean = False)
         writeLog("穩步清倉參數Save  myname=" & myname & "  save=" & save, False)
         ' Fields are joined in a fixed order with a trailing comma, and Load reads them back by
         ' position as tokens 0 to 34. Adding, removing or moving a field here means changing every

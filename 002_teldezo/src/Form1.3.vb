@@ -9,6 +9,7 @@ Imports TradeCom
 Imports QuoteCom
 Imports Telegram.Bot.Types.InputFiles
 Imports Telegram.Bot.Types
+Imports Color = System.Drawing.Color
 Imports Telegram.Bot.Types.Enums
 
 

@@ -22,7 +22,7 @@ Partial Public Class Form1
     ''' setup file, and, when save is True, also to the preset named by myname. The colour cues are
     ''' then refreshed.
     ''' </summary>
-    Public Sub 指定清倉參數Save(myname As String, save As Boolean, index As Integer)
+    Public Sub 指定清倉參數Save(myname As String, Optional save As Boolean = False, Optional index As Integer = 1)
         writeLog("指定清倉" & index & "參數Save  myname=" & myname & "  save=" & save, False)
         Dim data As String = ""
         ' The comma-separated position of each value is its only key in the file: 25 values, each

@@ -343,7 +343,7 @@ Partial Public Class Form1
     ''' followed by a comma. That gives 2 + 20 × 5 = 102 values. 買賣權, 履約價 and 買賣 are copied into
     ''' 花式下單 but not written.
     ''' </summary>
-    Public Sub 花式下單參數Save(myname As String, save As Boolean)
+    Public Sub 花式下單參數Save(myname As String, Optional save As Boolean = False)
         writeLog("花式下單參數Save  myname=" & myname & "  save=" & save, False)
         Dim data As String = ""
         花式下單.總開關 = 花式下單總開關CheckBox.Checked : data &= 花式下單.總開關 & ","

@@ -26,7 +26,7 @@ Partial Public Class Form1
     ''' Copies the controls into the 花式下單2 fields, which are what the timer actually uses. The setup
     ''' file is always rewritten; the named preset only when save is True.
     ''' </summary>
-    Sub 花式下單2參數Save(myname As String, save As Boolean)
+    Sub 花式下單2參數Save(myname As String, Optional save As Boolean = False)
         writeLog("花式下單2參數Save  myname=" & myname & "  save=" & save)
         Dim mypara As String = ""
         花式下單2.總開關 = 花式下單2總開關CheckBox.Checked

@@ -179,7 +179,7 @@ Partial Public Class Form1
     ''' The strategy fields are refreshed from the controls only here. RaiseOrderSetup.txt is always
     ''' written, and a named copy only when save is True.
     ''' </summary>
-    Public Sub 加碼策略參數Save(ByVal myname As String, save As Boolean)
+    Public Sub 加碼策略參數Save(ByVal myname As String, Optional save As Boolean = False)
         writeLog("加碼策略參數Save  myname=" & myname & "  save=" & save)
         Dim data As String = ""
 

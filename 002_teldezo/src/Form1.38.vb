@@ -205,7 +205,7 @@ Partial Public Class Form1
     ''' all. TrimmingOrderSetup.txt is always written. The named preset is written only when save is
     ''' True.
     ''' </summary>
-    Public Sub 減碼策略參數Save(myname As String, save As Boolean)
+    Public Sub 減碼策略參數Save(myname As String, Optional save As Boolean = False)
         writeLog("減碼策略參數Save" & "  myname=" & myname & "  save=" & save, False)
         Dim mystr = ""
 

@@ -136,7 +136,7 @@ Partial Public Class Form1
     ''' order is the file format: 閃電清倉參數Load reads the fields back by position, s(0) to s(39). Any
     ''' field added, removed or moved must be changed in both places, in the same order.
     ''' </summary>
-    Sub 閃電清倉參數Save(ByVal myname As String, ByVal save As Boolean)
+    Sub 閃電清倉參數Save(ByVal myname As String, Optional ByVal save As Boolean = False)
         writeLog("閃電清倉參數Save  myname=" + myname + "  save=" & save, False)
         ' Every field ends with a comma, so the 40 fields split into 41 parts, and the last part
         ' is empty. A ComboBox text that holds a comma would shift every later field.

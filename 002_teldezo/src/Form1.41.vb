@@ -344,7 +344,7 @@ Partial Public Class Form1
    ''' with the indices read in 加碼策略2參數Load. The working file is always rewritten; a named copy is
    ''' written only when save is True.
    ''' </summary>
-   Public Sub 加碼策略2參數Save(myname As String, save As Boolean)
+   Public Sub 加碼策略2參數Save(myname As String, Optional save As Boolean = False)
       writeLog("加碼策略2參數Save  myname=" & myname & "  save=" & save, False)
       Dim dataString As String = ""
       加碼策略2.總開關 = 加碼策略2總開關CheckBox.Checked : dataString = dataString & 加碼策略2.總開關 & ","

@@ -321,7 +321,7 @@ Partial Public Class Form1
     ''' Copies the controls into 減碼策略2 and writes them as a comma list with a trailing comma. The
     ''' field order here must match the indices used in 減碼策略2參數Load.
     ''' </summary>
-    Public Sub 減碼策略2參數Save(ByVal myname As String, ByVal save As Boolean)
+    Public Sub 減碼策略2參數Save(ByVal myname As String, Optional ByVal save As Boolean = False)
 
         writeLog("減碼策略2參數Save  myname=" & myname & "  save=" & save)
 

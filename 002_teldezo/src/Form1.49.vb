@@ -30,12 +30,12 @@ Partial Public Class Form1
                                           End If
                                           選擇的契約 = ContractComboBox.Text
                                           writeLog("選擇的契約 = " & 選擇的契約, False)
-                                          DosubOP(orderStr, ContractComboBox.Text)
+                                          DosubOPOrder(orderStr, ContractComboBox.Text)
                                       End Sub)
         orderThread.Start()
     End Sub
 
-    Private Sub DosubOP(ByVal STR As String, 選擇的契約 As String)
+    Private Sub DosubOPOrder(ByVal STR As String, 選擇的契約 As String)
         FindAsk1Bid1()
         'STR : C001508741 BS R1450000 1 (產生的 call賣出權利，ask替易成交)
         '      P001508742 SB R1400000 1 (產生的 put 買進權利，bid1替易成交)

@@ -18,7 +18,7 @@ Partial Public Class Form1
     ''' backfilled reports. Position counts, the chat notice and the simulated or real position book
     ''' are updated only when 回補資料 is False, so replaying backfill does not count a fill twice.
     ''' </summary>
-    Sub 成交回報(real As Boolean, bs As String, qty As Integer, dealQty As Integer, cancelQty As Integer, leaveQty As Integer, CP As String, strike As Integer, DealPrice As Decimal, RIF As String, symbolCode As String, 委託書號 As String, reportTime As String, 回補資料 As Boolean, Optional dealPrice1 As Double = 0, Optional dealPrice2 As Double = 0)
+    Sub 成交回報(real As Boolean, bs As String, qty As Integer, dealQty As Integer, cancelQty As Integer, leaveQty As Integer, CP As String, strike As Integer, DealPrice As Decimal, RIF As String, symbolCode As String, 委託書號 As String, reportTime As String, Optional 回補資料 As Boolean = False, Optional dealPrice1 As Double = 0, Optional dealPrice2 As Double = 0)
         ' Only live reports move 最後收到成交回報時間, so a burst of backfilled reports cannot make the feed
         ' look fresh.
         If 回補資料 = False Then

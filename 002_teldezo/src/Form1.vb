@@ -24,7 +24,7 @@ Partial Public Class Form1
     Dim cpu As New PerformanceCounter("Processor", "% Processor Time", "_Total")
     Dim memory As New PerformanceCounter("Memory", "% Committed Bytes in Use")
     Dim mydocpath As String = AppDomain.CurrentDomain.BaseDirectory
-    Dim sfile As New FileClassLibrary.Class1
+    Public sfile As New FileClassLibrary.Class1
 
     Dim 小數點顯示位數 As Integer = 2
     ''' <summary>
