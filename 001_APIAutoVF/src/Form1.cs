@@ -110,6 +110,7 @@ namespace API_AutoVF {
       tbBroker.Text = "";
       tbAccount.Text = "";
       tbPwd.Text = "";
+      for (int i = 0; i < MaskLength; i++) MaskedValue[i] = ' ';
       tbID.Focus();
     }
 
