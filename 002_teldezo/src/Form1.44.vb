@@ -1,6 +1,5 @@
 Imports System.Text
 Imports QuoteCom = Intelligence
-Imports TradeCom = Smart
 
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
