@@ -9,11 +9,11 @@ Imports System.Xml.Serialization
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Public 選擇權履約價ArrayList As ArrayList
+    Public 選擇權履約價ArrayList As New ArrayList
     Public 虛擬checkbox As Boolean
 
-    Dim OrderNo_Dic As Dictionary(Of String, OrderNoDicClass)
-    Dim LoadMyOI_Dic As Dictionary(Of String, loadMyOI_Class)
+    Dim OrderNo_Dic As New Dictionary(Of String, OrderNoDicClass)
+    Dim LoadMyOI_Dic As New Dictionary(Of String, loadMyOI_Class)
 
     Private WithEvents quote1 As Intelligence.QuoteCom
 

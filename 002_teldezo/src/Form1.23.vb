@@ -6,7 +6,7 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
 
-    Private 點數試算 As 點數試算Class
+    Private 點數試算 As New 點數試算Class
     ''' <summary>
     ''' These fields hold the last applied values. 點數試算ApplyColorChange compares the controls
     ''' against them, and the timer reads 點數試算定時 and 點數試算定時秒 from here.

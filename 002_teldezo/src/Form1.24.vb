@@ -25,26 +25,204 @@ Partial Public Class Form1
 #End Region
 
 #Region "TG"
-
+    Public TG_ChatId As String = ""
+    Private TG_稅, TG_存提款, TG_維持率 As String
+    Private TG_價平和 As Double
 #End Region
 
 
 #Region "Call總點數管控"
     Private Call總點數管控總開關 As Boolean
+    Private Call總點數二階段執行 As Boolean
+    Private Call總點數保證金不足 As Boolean
+    Private Call總點數保證金不足趴 As Decimal
+    Private Call總點數保證金不足趴RB As Boolean
+    Private Call總點數保證金不足錢 As Decimal
+    Private Call總點數保證金不足錢RB As Boolean
+    Private Call總點數全階段執行 As Boolean
+    Private Call總點數大於1價位 As String
+    Private Call總點數大於1價位2 As String
+    Private Call總點數大於1優先平價內 As Boolean
+    Private Call總點數大於1口數 As Decimal
+    Private Call總點數大於1口數2 As Decimal
+    Private Call總點數大於1操作 As String
+    Private Call總點數大於1操作2 As String
+    Private Call總點數大於1檔位 As String
+    Private Call總點數大於1檔位2 As String
+    Private Call總點數大於1秒數 As Decimal
+    Private Call總點數大於1複合單 As Boolean
+    Private Call總點數大於1點數 As Decimal
+    Private Call總點數大於2價位 As String
+    Private Call總點數大於2價位2 As String
+    Private Call總點數大於2優先平價內 As Boolean
+    Private Call總點數大於2口數 As Decimal
+    Private Call總點數大於2口數2 As Decimal
+    Private Call總點數大於2操作 As String
+    Private Call總點數大於2操作2 As String
+    Private Call總點數大於2檔位 As String
+    Private Call總點數大於2檔位2 As String
+    Private Call總點數大於2秒數 As Decimal
+    Private Call總點數大於2複合單 As Boolean
+    Private Call總點數大於2點數 As Decimal
+    Private Call總點數小於1價位 As String
+    Private Call總點數小於1價位2 As String
+    Private Call總點數小於1優先平價內 As Boolean
+    Private Call總點數小於1口數 As Decimal
+    Private Call總點數小於1口數2 As Decimal
+    Private Call總點數小於1操作 As String
+    Private Call總點數小於1操作2 As String
+    Private Call總點數小於1檔位 As String
+    Private Call總點數小於1檔位2 As String
+    Private Call總點數小於1秒數 As Decimal
+    Private Call總點數小於1複合單 As Boolean
+    Private Call總點數小於1點數 As Decimal
+    Private Call總點數小於2價位 As String
+    Private Call總點數小於2價位2 As String
+    Private Call總點數小於2優先平價內 As Boolean
+    Private Call總點數小於2口數 As Decimal
+    Private Call總點數小於2口數2 As Decimal
+    Private Call總點數小於2操作 As String
+    Private Call總點數小於2操作2 As String
+    Private Call總點數小於2檔位 As String
+    Private Call總點數小於2檔位2 As String
+    Private Call總點數小於2秒數 As Decimal
+    Private Call總點數小於2複合單 As Boolean
+    Private Call總點數小於2點數 As Decimal
+    Private Call總點數新賣點數小 As Decimal
+    Private Call總點數日盤刪單 As Boolean
+    Private Call總點數日盤刪單秒數 As Decimal
+    Private Call總點數智能a As Decimal
+    Private Call總點數智能b As Decimal
+    Private Call總點數智能c As Decimal
+    Private Call總點數智能d As Decimal
+    Private Call總點數智能e As Decimal
+    Private Call總點數智能移檔 As Boolean
+    Private Call總點數點數小移檔 As Boolean
 #End Region
 
 #Region "Put總點數管控"
     Private Put總點數管控總開關 As Boolean
+    Private Put總點數二階段執行 As Boolean
+    Private Put總點數保證金不足 As Boolean
+    Private Put總點數保證金不足趴 As Decimal
+    Private Put總點數保證金不足趴RB As Boolean
+    Private Put總點數保證金不足錢 As Decimal
+    Private Put總點數保證金不足錢RB As Boolean
+    Private Put總點數全階段執行 As Boolean
+    Private Put總點數大於1價位 As String
+    Private Put總點數大於1價位2 As String
+    Private Put總點數大於1優先平價內 As Boolean
+    Private Put總點數大於1口數 As Decimal
+    Private Put總點數大於1口數2 As Decimal
+    Private Put總點數大於1操作 As String
+    Private Put總點數大於1操作2 As String
+    Private Put總點數大於1檔位 As String
+    Private Put總點數大於1檔位2 As String
+    Private Put總點數大於1秒數 As Decimal
+    Private Put總點數大於1複合單 As Boolean
+    Private Put總點數大於1點數 As Decimal
+    Private Put總點數大於2價位 As String
+    Private Put總點數大於2價位2 As String
+    Private Put總點數大於2優先平價內 As Boolean
+    Private Put總點數大於2口數 As Decimal
+    Private Put總點數大於2口數2 As Decimal
+    Private Put總點數大於2操作 As String
+    Private Put總點數大於2操作2 As String
+    Private Put總點數大於2檔位 As String
+    Private Put總點數大於2檔位2 As String
+    Private Put總點數大於2秒數 As Decimal
+    Private Put總點數大於2複合單 As Boolean
+    Private Put總點數大於2點數 As Decimal
+    Private Put總點數小於1價位 As String
+    Private Put總點數小於1價位2 As String
+    Private Put總點數小於1優先平價內 As Boolean
+    Private Put總點數小於1口數 As Decimal
+    Private Put總點數小於1口數2 As Decimal
+    Private Put總點數小於1操作 As String
+    Private Put總點數小於1操作2 As String
+    Private Put總點數小於1檔位 As String
+    Private Put總點數小於1檔位2 As String
+    Private Put總點數小於1秒數 As Decimal
+    Private Put總點數小於1複合單 As Boolean
+    Private Put總點數小於1點數 As Decimal
+    Private Put總點數小於2價位 As String
+    Private Put總點數小於2價位2 As String
+    Private Put總點數小於2優先平價內 As Boolean
+    Private Put總點數小於2口數 As Decimal
+    Private Put總點數小於2口數2 As Decimal
+    Private Put總點數小於2操作 As String
+    Private Put總點數小於2操作2 As String
+    Private Put總點數小於2檔位 As String
+    Private Put總點數小於2檔位2 As String
+    Private Put總點數小於2秒數 As Decimal
+    Private Put總點數小於2複合單 As Boolean
+    Private Put總點數小於2點數 As Decimal
+    Private Put總點數新賣點數小 As Decimal
+    Private Put總點數日盤刪單 As Boolean
+    Private Put總點數日盤刪單秒數 As Decimal
+    Private Put總點數智能a As Decimal
+    Private Put總點數智能b As Decimal
+    Private Put總點數智能c As Decimal
+    Private Put總點數智能d As Decimal
+    Private Put總點數智能e As Decimal
+    Private Put總點數智能移檔 As Boolean
+    Private Put總點數點數小移檔 As Boolean
 #End Region
 
 #Region "保證金回收1"
+    Private 上次保證金回收金額Log As String
+    Private 已寫過保證金回收超時Log As Boolean
 #End Region
 
 #Region "保證金回收2"
+    Private 上次保證金回收2金額Log, 上次保證金回收2狀態Log As String
+    Private 已寫過保證金回收2超時Log As Boolean
 #End Region
 
 #Region "CP比值平衡法"
     Private CP比值平衡法總開關 As Boolean
+    Private CP比值平衡法AI智能上限 As Decimal
+    Private CP比值平衡法AI智能下限 As Decimal
+    Private CP比值平衡法下單間距秒數 As Integer
+    Private CP比值平衡法不下總量低於 As Integer
+    Private CP比值平衡法不介於1上限 As Decimal
+    Private CP比值平衡法不介於1下限 As Decimal
+    Private CP比值平衡法不介於1價位a As String
+    Private CP比值平衡法不介於1價位b As String
+    Private CP比值平衡法不介於1優先平價內 As Boolean
+    Private CP比值平衡法不介於1口數a As Integer
+    Private CP比值平衡法不介於1口數b As Integer
+    Private CP比值平衡法不介於1檔位a As String
+    Private CP比值平衡法不介於1檔位b As String
+    Private CP比值平衡法不介於2上限 As Decimal
+    Private CP比值平衡法不介於2下限 As Decimal
+    Private CP比值平衡法不介於2價位a As String
+    Private CP比值平衡法不介於2價位b As String
+    Private CP比值平衡法不介於2優先平價內 As Boolean
+    Private CP比值平衡法不介於2口數a As Integer
+    Private CP比值平衡法不介於2口數b As Integer
+    Private CP比值平衡法不介於2檔位a As String
+    Private CP比值平衡法不介於2檔位b As String
+    Private CP比值平衡法不介於3上限 As Decimal
+    Private CP比值平衡法不介於3下限 As Decimal
+    Private CP比值平衡法不介於3價位a As String
+    Private CP比值平衡法不介於3價位b As String
+    Private CP比值平衡法不介於3優先平價內 As Boolean
+    Private CP比值平衡法不介於3口數a As Integer
+    Private CP比值平衡法不介於3口數b As Integer
+    Private CP比值平衡法不介於3檔位a As String
+    Private CP比值平衡法不介於3檔位b As String
+    Private CP比值平衡法保證金不足趴RB As Boolean
+    Private CP比值平衡法保證金不足錢 As Integer
+    Private CP比值平衡法保證金不足錢RB As Boolean
+    Private CP比值平衡法新賣點數小 As Integer
+    Private CP比值平衡法日盤刪單 As Boolean
+    Private CP比值平衡法日盤刪單秒數 As Integer
+    Private CP比值平衡法智能上限 As Integer
+    Private CP比值平衡法智能下限 As Integer
+    Private CP比值平衡法智能口數 As Integer
+    Private CP比值平衡法智能移檔 As Boolean
+    Private CP比值平衡法買賣權皆負保證金不足停止 As Boolean
 #End Region
 
 #Region "雙賣建倉"
@@ -97,7 +275,7 @@ Partial Public Class Form1
 #End Region
 
 #Region "雙買建倉"
-    Dim 雙買建倉 As 雙買建倉Class
+    Dim 雙買建倉 As New 雙買建倉Class
     Private 雙買建倉總開關 As Boolean
 
 #End Region
@@ -110,45 +288,45 @@ Partial Public Class Form1
 #End Region
 
 #Region "指定清倉"
-    Dim 指定清倉1 As 指定清倉Class
-    Dim 指定清倉2 As 指定清倉Class
-    Dim 指定清倉3 As 指定清倉Class
+    Dim 指定清倉1 As New 指定清倉Class
+    Dim 指定清倉2 As New 指定清倉Class
+    Dim 指定清倉3 As New 指定清倉Class
 
 #End Region
 
 #Region "花式下單"
-    Public 花式下單 As 花式下單Class
+    Public 花式下單 As New 花式下單Class
 
 #End Region
 
 #Region "花式下單2"
-    Public 花式下單2 As 花式下單2Class
+    Public 花式下單2 As New 花式下單2Class
 
 
 #End Region
 
 #Region "加碼策略"
-    Public 加碼策略 As 加碼策略Class
+    Public 加碼策略 As New 加碼策略Class
 
 #End Region
 
 #Region "減碼策略"
-    Public 減碼策略 As 減碼策略Class
+    Public 減碼策略 As New 減碼策略Class
 
 #End Region
 
 #Region "閃電清倉"
-    Dim 閃電清倉 As 閃電清倉Class
+    Dim 閃電清倉 As New 閃電清倉Class
 
 #End Region
 
 #Region "加碼策略2"
-    Public 加碼策略2 As 加碼策略2Class
+    Public 加碼策略2 As New 加碼策略2Class
 
 #End Region
 
 #Region "減碼策略2"
-    Public 減碼策略2 As 減碼策略2Class
+    Public 減碼策略2 As New 減碼策略2Class
 
 #End Region
 #End Region

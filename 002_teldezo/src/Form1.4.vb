@@ -23,11 +23,11 @@ Imports System.IO.Compression
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Private 委託單號詳細資料 As Dictionary(Of String, 委託單號詳細資料class)
+    Private 委託單號詳細資料 As New Dictionary(Of String, 委託單號詳細資料class)
 
-    Public 設定 As 設定Class
+    Public 設定 As New 設定Class
 
-    Private CP比值平衡法 As CP比值平衡法Class
+    Private CP比值平衡法 As New CP比值平衡法Class
 
     Public WithEvents TG2 As TelegramBotClient
 

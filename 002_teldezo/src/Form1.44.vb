@@ -14,7 +14,7 @@ Partial Public Class Form1
     ''' Keyed by account. A true value means the back-fill of order reports for that account has
     ''' finished. 產出成交回報 writes fill rows only after that.
     ''' </summary>
-    Private 凱基委託回報回補結束_dic As Dictionary(Of String, Boolean)
+    Private 凱基委託回報回補結束_dic As New Dictionary(Of String, Boolean)
 
     '新增下單理由回報寫檔
     Public Sub 產出下單理由回報(ByVal 下單者 As String, ByVal BS As String, ByVal CP As String, ByVal 代碼 As String, ByVal 說明 As String)

@@ -332,15 +332,15 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Call總點數 As Call總點數管控Class
-    Private Put總點數 As Put總點數管控Class
-    Private 保證金回收 As 保證金回收Class
-    Private 保證金回收2 As 保證金回收2Class
+    Private Call總點數 As New Call總點數管控Class
+    Private Put總點數 As New Put總點數管控Class
+    Private 保證金回收 As New 保證金回收Class
+    Private 保證金回收2 As New 保證金回收2Class
 
-    Private 雙賣建倉 As 雙賣建倉Class
+    Private 雙賣建倉 As New 雙賣建倉Class
     Private 雙賣建倉預約時間1, 雙賣建倉預約時間2 As Date
 
-    Private 穩步清倉 As 穩步清倉Class
+    Private 穩步清倉 As New 穩步清倉Class
     Private 穩步清倉預約時間1, 穩步清倉預約時間2 As Date
 
     Private 無憑證 As Boolean

@@ -112,7 +112,7 @@ Partial Public Class Form1
 	End Sub
 	Public GoogleSheetIndex As Integer
 	Public GoogleSheet初始化 As Boolean
-	Public gs As GoogleSheet_Class
+	Public gs As New GoogleSheet_Class
 	Private Sub SaveGoogleSheetTimer_Tick(sender As Object, e As EventArgs) Handles SaveGoogleSheetTimer.Tick
 		' Without a spreadsheet ID the tick returns before the interval is re-randomised.
 		If gs.表單ID = "" Then Exit Sub
