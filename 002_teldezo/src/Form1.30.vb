@@ -277,9 +277,9 @@ Partial Public Class Form1
     Public Sub 穩步清倉畫面預設()
         穩步清倉重啟總開關狀態ComboBox.SelectedIndex = 2
         穩步清倉價位ComboBox.SelectedIndex = 2
-        穩步清倉預約時間1DateTimePicker.Text = Now.ToString("yyyy/MM/dd") + " 13:30:00"
-        穩步清倉預約時間2DateTimePicker.Text = Now.ToString("yyyy/MM/dd") + " 02:30:00"
-        穩步清倉預約時間3DateTimePicker.Text = Now.ToString("yyyy/MM/dd") + " 04:17:43"
+        穩步清倉預約時間1DateTimePicker.Value = Now.ToString("yyyy/MM/dd") + " 13:30:00"
+        穩步清倉預約時間2DateTimePicker.Value = Now.ToString("yyyy/MM/dd") + " 02:30:00"
+        穩步清倉預約時間3DateTimePicker.Value = Now.ToString("yyyy/MM/dd") + " 04:17:43"
         ' This runs after the controls hold their default values.
         Call 穩步清倉初始委派()
     End Sub

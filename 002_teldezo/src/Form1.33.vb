@@ -72,9 +72,9 @@ Partial Public Class Form1
                     指定清倉1定時啟動1CheckBox.Checked = strArr(19)
                     指定清倉1定時啟動2CheckBox.Checked = strArr(20)
                     指定清倉1定時啟動3CheckBox.Checked = strArr(21)
-                    指定清倉1預約時間1DateTimePicker.Text = strArr(22)
-                    指定清倉1預約時間2DateTimePicker.Text = strArr(23)
-                    指定清倉1預約時間3DateTimePicker.Text = strArr(24)
+                    指定清倉1預約時間1DateTimePicker.Value = strArr(22)
+                    指定清倉1預約時間2DateTimePicker.Value = strArr(23)
+                    指定清倉1預約時間3DateTimePicker.Value = strArr(24)
 
                 ElseIf index = 2 Then
                     指定清倉2總開關CheckBox.Checked = strArr(0)
@@ -99,9 +99,9 @@ Partial Public Class Form1
                     指定清倉2定時啟動1CheckBox.Checked = strArr(19)
                     指定清倉2定時啟動2CheckBox.Checked = strArr(20)
                     指定清倉2定時啟動3CheckBox.Checked = strArr(21)
-                    指定清倉2預約時間1DateTimePicker.Text = strArr(22)
-                    指定清倉2預約時間2DateTimePicker.Text = strArr(23)
-                    指定清倉2預約時間3DateTimePicker.Text = strArr(24)
+                    指定清倉2預約時間1DateTimePicker.Value = strArr(22)
+                    指定清倉2預約時間2DateTimePicker.Value = strArr(23)
+                    指定清倉2預約時間3DateTimePicker.Value = strArr(24)
 
                 ElseIf index = 3 Then
                     指定清倉3總開關CheckBox.Checked = strArr(0)
@@ -126,9 +126,9 @@ Partial Public Class Form1
                     指定清倉3定時啟動1CheckBox.Checked = strArr(19)
                     指定清倉3定時啟動2CheckBox.Checked = strArr(20)
                     指定清倉3定時啟動3CheckBox.Checked = strArr(21)
-                    指定清倉3預約時間1DateTimePicker.Text = strArr(22)
-                    指定清倉3預約時間2DateTimePicker.Text = strArr(23)
-                    指定清倉3預約時間3DateTimePicker.Text = strArr(24)
+                    指定清倉3預約時間1DateTimePicker.Value = strArr(22)
+                    指定清倉3預約時間2DateTimePicker.Value = strArr(23)
+                    指定清倉3預約時間3DateTimePicker.Value = strArr(24)
 
                 End If
 

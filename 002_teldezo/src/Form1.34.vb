@@ -227,9 +227,9 @@ Partial Public Class Form1
             指定清倉1上限檔位ComboBox.SelectedIndex = 0
             指定清倉1庫存BSComboBox.SelectedIndex = 2
             指定清倉1庫存CPComboBox.SelectedIndex = 2
-            指定清倉1預約時間1DateTimePicker.Text = Now.ToString("yyyy/MM/dd") & " 13:15:00"
-            指定清倉1預約時間2DateTimePicker.Text = Now.ToString("yyyy/MM/dd") & " 04:30:00"
-            指定清倉1預約時間3DateTimePicker.Text = Now.ToString("yyyy/MM/dd") & " 04:40:00"
+            指定清倉1預約時間1DateTimePicker.Value = Now.ToString("yyyy/MM/dd") & " 13:15:00"
+            指定清倉1預約時間2DateTimePicker.Value = Now.ToString("yyyy/MM/dd") & " 04:30:00"
+            指定清倉1預約時間3DateTimePicker.Value = Now.ToString("yyyy/MM/dd") & " 04:40:00"
         ElseIf index = 2 Then
             指定清倉2重啟總開關狀態ComboBox.SelectedIndex = 2
             指定清倉2價位ComboBox.SelectedIndex = 2
@@ -237,9 +237,9 @@ Partial Public Class Form1
             指定清倉2上限檔位ComboBox.SelectedIndex = 0
             指定清倉2庫存BSComboBox.SelectedIndex = 2
             指定清倉2庫存CPComboBox.SelectedIndex = 2
-            指定清倉2預約時間1DateTimePicker.Text = Now.ToString("yyyy/MM/dd") & " 13:15:00"
-            指定清倉2預約時間2DateTimePicker.Text = Now.ToString("yyyy/MM/dd") & " 04:30:00"
-            指定清倉2預約時間3DateTimePicker.Text = Now.ToString("yyyy/MM/dd") & " 04:40:00"
+            指定清倉2預約時間1DateTimePicker.Value = Now.ToString("yyyy/MM/dd") & " 13:15:00"
+            指定清倉2預約時間2DateTimePicker.Value = Now.ToString("yyyy/MM/dd") & " 04:30:00"
+            指定清倉2預約時間3DateTimePicker.Value = Now.ToString("yyyy/MM/dd") & " 04:40:00"
         ElseIf index = 3 Then
             指定清倉3重啟總開關狀態ComboBox.SelectedIndex = 2
             指定清倉3價位ComboBox.SelectedIndex = 2
@@ -247,9 +247,9 @@ Partial Public Class Form1
             指定清倉3上限檔位ComboBox.SelectedIndex = 0
             指定清倉3庫存BSComboBox.SelectedIndex = 2
             指定清倉3庫存CPComboBox.SelectedIndex = 2
-            指定清倉3預約時間1DateTimePicker.Text = Now.ToString("yyyy/MM/dd") & " 13:15:00"
-            指定清倉3預約時間2DateTimePicker.Text = Now.ToString("yyyy/MM/dd") & " 04:30:00"
-            指定清倉3預約時間3DateTimePicker.Text = Now.ToString("yyyy/MM/dd") & " 04:40:00"
+            指定清倉3預約時間1DateTimePicker.Value = Now.ToString("yyyy/MM/dd") & " 13:15:00"
+            指定清倉3預約時間2DateTimePicker.Value = Now.ToString("yyyy/MM/dd") & " 04:30:00"
+            指定清倉3預約時間3DateTimePicker.Value = Now.ToString("yyyy/MM/dd") & " 04:40:00"
         End If
         指定清倉初始委派(index)
     End Sub

@@ -188,7 +188,7 @@ Partial Public Class Form1
         s += 閃電清倉.定時啟動3 & ","
         閃電清倉.預約時間1 = 閃電清倉預約時間1DateTimePicker.Value
         ' Date values are turned into text in the current culture's format. Load gives this text
-        ' back to DateTimePicker.Text.
+        ' back to DateTimePicker.Value.
         s += 閃電清倉.預約時間1 & ","
         閃電清倉.預約時間2 = 閃電清倉預約時間2DateTimePicker.Value
         s += 閃電清倉.預約時間2 & ","
@@ -296,9 +296,9 @@ Partial Public Class Form1
             閃電清倉定時啟動1CheckBox.Checked = s(19)
             閃電清倉定時啟動2CheckBox.Checked = s(20)
             閃電清倉定時啟動3CheckBox.Checked = s(21)
-            閃電清倉預約時間1DateTimePicker.Text = s(22)
-            閃電清倉預約時間2DateTimePicker.Text = s(23)
-            閃電清倉預約時間3DateTimePicker.Text = s(24)
+            閃電清倉預約時間1DateTimePicker.Value = s(22)
+            閃電清倉預約時間2DateTimePicker.Value = s(23)
+            閃電清倉預約時間3DateTimePicker.Value = s(24)
             閃電清倉完畢啟動CheckBox.Checked = s(25)
             閃電清倉完畢啟動CP比值平衡法CheckBox.Checked = s(26)
             閃電清倉完畢啟動Call總點數管控CheckBox.Checked = s(27)

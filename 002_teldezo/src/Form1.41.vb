@@ -148,9 +148,9 @@ Partial Public Class Form1
       閃電清倉上限檔位ComboBox.SelectedIndex = 0
       閃電清倉庫存BSComboBox.SelectedIndex = 2
       閃電清倉庫存CPComboBox.SelectedIndex = 2
-      閃電清倉預約時間1DateTimePicker.Text = Now.ToString("yyyy/MM/dd") & " 13:15:00"
-      閃電清倉預約時間2DateTimePicker.Text = Now.ToString("yyyy/MM/dd") & " 04:30:00"
-      閃電清倉預約時間3DateTimePicker.Text = Now.ToString("yyyy/MM/dd") & " 04:40:00"
+      閃電清倉預約時間1DateTimePicker.Value = Now.ToString("yyyy/MM/dd") & " 13:15:00"
+      閃電清倉預約時間2DateTimePicker.Value = Now.ToString("yyyy/MM/dd") & " 04:30:00"
+      閃電清倉預約時間3DateTimePicker.Value = Now.ToString("yyyy/MM/dd") & " 04:40:00"
       閃電清倉初始委派()
    End Sub
 
