@@ -484,7 +484,7 @@ namespace TradeComExample
             switch (staus)
             {
                 case COM_STATUS.COM_ONLINE:
-                    AddInfo("登入成功:" + com.Accounts);
+                    AddInfo("登入成功:" + string.Join(",", com.Accounts));
                     break;
                 case COM_STATUS.COM_LOGINFAIL:
                     AddInfo(string.Format("登入失敗:[{0}]", encoding.GetString(msg)));

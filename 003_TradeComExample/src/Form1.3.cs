@@ -243,11 +243,11 @@ namespace TradeComExample
             }
             else if (cbMarket.SelectedIndex == 2)
             {
-                Market = MARKET_FLAG.KMOPTION;
+                Market = MARKET_FLAG.KMFUTURE;
             }
             else if (cbMarket.SelectedIndex == 3)
             {
-                Market = MARKET_FLAG.KMFUTURE;
+                Market = MARKET_FLAG.KMOPTION;
             }
 
             // This throws IndexOutOfRangeException if the side box is empty. Any first character

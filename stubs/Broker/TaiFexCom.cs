@@ -154,6 +154,7 @@ namespace Smart
             }
             connected = false;
             login = null;
+            UnregisterTopics();
             Post(() => RaiseStatus(COM_STATUS.DISCONNECTED, "已登出"));
         }
 

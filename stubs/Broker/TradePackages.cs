@@ -44,7 +44,7 @@ namespace Package
         public PT02011() { DT = (ushort)Package.DT.P002011; }
         public long RequestId;
         public string OrderNo, OrderFunc, FrontOffice, BrokerId, Account, TradeDate, ReportTime, WebID, CNT, Symbol, Side, Market,
-            DealPrice, DealQty, CumQty, LeaveQty, MarketNo, Symbol1, DealPrice1, Qty1, BS1, Symbol2, DealPrice2, Qty2, BS2, Trader, ReportTime2;
+            DealPrice, DealQty, CumQty, LeaveQty, MarketNo, Symbol1, DealPrice1, Qty1, BS1 = "", Symbol2, DealPrice2, Qty2, BS2 = "", Trader, ReportTime2;
     }
 
     /// <summary>Domestic single-leg report (pushed by the server; not sent by this stand-in).</summary>

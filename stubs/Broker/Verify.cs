@@ -27,8 +27,6 @@ namespace Smart
 {
     public partial class TaiFexCom
     {
-        const string MonthLetters = "ABCDEFGHIJKL";
-
         /// <summary>
         /// Sends a request package. A 6005 is answered on OnRcvByteData with type 6006 and a 26-byte
         /// body: request id (8), BrokerId (7), Account (7), ErrCode (4): "0000" when the sender is
@@ -65,17 +63,12 @@ namespace Smart
         /// <summary>
         /// Futures symbol: commodity, month letter (A = January … L = December) and the year's last
         /// digit, e.g. ("MXF", "202612", "") gives MXFL6. A second month gives a spread, "/" then the
-        /// second month's letter and digit.
+        /// second month's letter and digit. A custom product (5 letters) takes its expiry yymmdd as is.
         /// </summary>
         public string GenFutSymbol(string commodity, string yyyyMM, string ym2)
         {
-            string s = commodity + MonthCode(yyyyMM);
-            return string.IsNullOrEmpty(ym2) ? s : s + "/" + MonthCode(ym2);
-        }
-
-        static string MonthCode(string yyyyMM)
-        {
-            return MonthLetters[int.Parse(yyyyMM.Substring(4, 2)) - 1].ToString() + yyyyMM[3];
+            string s = commodity + Desk.MonthPart(commodity, yyyyMM, "");
+            return string.IsNullOrEmpty(ym2) ? s : s + "/" + Desk.MonthPart(commodity, ym2, "");
         }
     }
 }
