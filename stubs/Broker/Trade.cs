@@ -109,10 +109,10 @@ namespace Smart
                 string previous;
                 if (lastLogins.TryGetValue(id, out previous))
                 {
-                    last.LastLoginTime = previous;
-                    last.LastLoginIP = MyIP;
+                    last.LastLoginTime = previous.Split('|')[0];
+                    last.LastLoginIP = previous.Split('|')[1];
                 }
-                lastLogins[id] = Desk.Now("yyyy/MM/dd HH:mm:ss");
+                lastLogins[id] = Desk.Now("yyyy/MM/dd HH:mm:ss") + "|" + MyIP;
                 foreach (AccountItem a in found.Accounts)
                 {
                     string domestic = Desk.Topic(a.BrokerId, a.Account, false), foreign = Desk.Topic(a.BrokerId, a.Account, true);
