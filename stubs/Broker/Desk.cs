@@ -254,6 +254,9 @@ namespace Smart
                 }
         }
 
+        /// <summary>Orders still working (their margin is held).</summary>
+        internal static IEnumerable<SimOrder> Resting { get { return orders.Where(o => !o.Cancelled && o.Leaves > 0); } }
+
         /// <summary>The day's reports on a topic, in the order they went out.</summary>
         internal static List<PackageBase> Journal(string topic)
         {

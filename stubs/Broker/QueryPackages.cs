@@ -1,4 +1,4 @@
-// Broker stand-in: the account-query, money, notice and combine/split reply packages (filled by the query side).
+// Broker stand-in: the account-query, money, notice and combine/split reply packages (filled by Queries.cs).
 using System.Collections.Generic;
 
 namespace Package
@@ -142,7 +142,8 @@ namespace Package
     {
         public P001649() { DT = (ushort)Package.DT.P001649; }
         public int Code;
-        public string ErrorMsg;
+        public string ErrorMsg, BrokerId, Account, Message;
+        public long RequestID;
     }
 
     public partial class P001651 : PackageBase
@@ -169,6 +170,12 @@ namespace Package
     {
         public P001657() { DT = (ushort)Package.DT.P001657; }
         public int Code, RowsCount;
+        public List<P001657_2> Detail = new List<P001657_2>();
+    }
+
+    public partial class P001657_2 : PackageBase
+    {
+        public string Webid, Seqno, ApplyNo, Currency, Amt, Status, UpdateDate, UpdateTime;
     }
 
     public partial class P001659 : PackageBase
@@ -189,7 +196,8 @@ namespace Package
     {
         public P001665() { DT = (ushort)Package.DT.P001665; }
         public int Code;
-        public string ErrorMsg;
+        public string ErrorMsg, BrokerId, Account, Message;
+        public long RequestID;
     }
 
     public partial class P001667 : PackageBase
@@ -204,18 +212,22 @@ namespace Package
     {
         public P001669() { DT = (ushort)Package.DT.P001669; }
         public int Code;
-        public string ErrorMsg;
+        public string ErrorMsg, BrokerId, Account, Message;
+        public long RequestID;
     }
 
+    /// <summary>One notice (RetriveNotice); P001702 follows the last with their count.</summary>
     public partial class P001701 : PackageBase
     {
         public P001701() { DT = (ushort)Package.DT.P001701; }
         public int Code;
+        public string Market, Kind, Seq, Date, Title;
     }
 
     public partial class P001702 : PackageBase
     {
         public P001702() { DT = (ushort)Package.DT.P001702; }
-        public int Code;
+        public int Code, Count;
+        public string Market, Kind;
     }
 }

@@ -228,6 +228,8 @@ namespace Smart
         public string Account { get; set; }
         public string IB { get; set; }
         public bool ApiApplied { get; set; }
+        /// <summary>Money on deposit at the start of the day, "currency=amount" joined by '/'.</summary>
+        public string Deposit { get; set; }
     }
 
     /// <summary>The stand-in's data file accounts.txt, read once, beside the assembly.</summary>
@@ -258,6 +260,11 @@ namespace Smart
             return logins.Value.FirstOrDefault(l => l.Id == id);
         }
 
+        internal static AccountItem Account(string brokerId, string account)
+        {
+            return logins.Value.SelectMany(l => l.Accounts).FirstOrDefault(a => a.BrokerId == brokerId && a.Account == account);
+        }
+
         static List<Login> Load()
         {
             string path = Path.Combine(Path.GetDirectoryName(typeof(BrokerData).Assembly.Location), "accounts.txt");
@@ -270,7 +277,7 @@ namespace Smart
                 foreach (string acct in f[3].Split(';'))
                 {
                     string[] a = acct.Split(':');
-                    l.Accounts.Add(new AccountItem { BrokerId = a[0], Account = a[1], IB = a[2], ApiApplied = a[3] == "Y" });
+                    l.Accounts.Add(new AccountItem { BrokerId = a[0], Account = a[1], IB = a[2], ApiApplied = a[3] == "Y", Deposit = a.Length > 4 ? a[4] : "" });
                 }
                 list.Add(l);
             }

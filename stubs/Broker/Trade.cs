@@ -218,6 +218,8 @@ namespace Smart
                 case -9: return "委託已全部成交";
                 case -10: return "委託已刪單";
                 case -11: return "停損價格錯誤";
+                case -12: return "查無未平倉部位";
+                case -13: return "部位無法組拆";
                 default: return "未定義的錯誤碼(" + code + ")";
             }
         }

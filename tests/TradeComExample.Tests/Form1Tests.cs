@@ -11,7 +11,7 @@ using Xunit;
 namespace TradeComExample.Tests
 {
     /// <summary>003's session and order jobs through Form1 as Program starts it, against the broker stand-in.</summary>
-    public class Form1Tests : IDisposable
+    public partial class Form1Tests : IDisposable
     {
         const BindingFlags Any = BindingFlags.Public | BindingFlags.NonPublic | BindingFlags.Instance;
         const string Broker = "F004000", Account = "8298230";
