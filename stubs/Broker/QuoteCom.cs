@@ -31,12 +31,12 @@ namespace Intelligence
 
         public void RetriveLastPrice(string symbol)
         {
-            throw new NotImplementedException("002 quote feed (issue 6)");
+            throw new NotImplementedException("002_teldezo: broker connection, quote feed, option chain and market view");
         }
 
         public void SubQuotes(string symbols)
         {
-            throw new NotImplementedException("002 quote feed (issue 6)");
+            throw new NotImplementedException("002_teldezo: broker connection, quote feed, option chain and market view");
         }
 
         public void Dispose()
