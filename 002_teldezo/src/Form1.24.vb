@@ -25,7 +25,7 @@ Partial Public Class Form1
 #End Region
 
 #Region "TG"
-    Public TG_ChatId As String = ""
+    Private TG_ChatId As String = ""
     Private TG_稅, TG_存提款, TG_維持率 As String
     Private TG_價平和 As Double
 #End Region
