@@ -17,6 +17,7 @@ Partial Public Class Form1
         writeLog("tfcom_OnRcvMessage  Package.DT = " & Package.DT)
 
         If Package.DT = CUShort("1503") Then
+            登入帳號(DirectCast(Package, P001503))
         ElseIf Package.DT = CUShort("2002") Then
             Dim pt = DirectCast(Package, PT02002)
             ' While 虛擬checkbox is True no CNT mapping is recorded, so broker reports received

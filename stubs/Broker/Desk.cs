@@ -166,9 +166,12 @@ namespace Smart
         }
 
         /// <summary>The contract's current price: futures follow their underlying plus carry, options intrinsic plus time value.</summary>
-        internal static decimal Price(SimLeg leg)
+        internal static decimal Price(SimLeg leg) { return PriceAt(leg, 0); }
+
+        /// <summary>The price with the underlying moved by shift (the quote feed's delta).</summary>
+        internal static decimal PriceAt(SimLeg leg, decimal shift)
         {
-            decimal u = Level(leg.Underlying), tick = bases[leg.Underlying][1];
+            decimal u = Level(leg.Underlying) + shift, tick = bases[leg.Underlying][1];
             if (!leg.Option) return Math.Max(tick, Round(u * (1 + 0.002m * leg.MonthsAway), tick));
             decimal intrinsic = Math.Max(0, leg.CP == "C" ? u - leg.Strike : leg.Strike - u);
             double away = (double)((u - leg.Strike) / (u * 0.04m));
@@ -319,7 +322,7 @@ namespace Smart
         }
 
         /// <summary>Starts the market clock: every half second each underlying moves a little and resting orders are matched.</summary>
-        static void Start()
+        internal static void Start()
         {
             if (ticker != null) return;
             ticker = new System.Threading.Timer(_ =>
