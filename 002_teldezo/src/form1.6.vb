@@ -103,7 +103,7 @@ Partial Public Class Form1
                                                              SaveMyOI()
                                                          End If
                                                          ' 更新顯示資料表格
-                                                         OrderStatusDataGridView.Rows(i).Cells("已成交口數O").Value = dealQty.ToString
+                                                         OrderStatusDataGridView.Rows(i).Cells("成交量O").Value = dealQty.ToString
                                                          OrderStatusDataGridView.Rows(i).Defaultcellstyle.backcolor = Color.Pink
 
                                                          '更新 在倉部位表格雙擊加入部位三顆按鈕狀態
@@ -120,7 +120,7 @@ Partial Public Class Form1
                                                          ' This is read before the status cell is overwritten
                                                          ' below, because the 取 branch depends on the old 刪
                                                          ' state.
-                                                         Dim 正在刪 As Boolean = OrderStatusDataGridView.Rows(i).Cells("委託狀態O").Value.ToString.Contains("正在刪")
+                                                         Dim 正在刪 As Boolean = OrderStatusDataGridView.Rows(i).Cells("委託回報O").Value.ToString.Contains("正在刪")
 
                                                          ' These checks run in order, so a later match
                                                          ' overrides an earlier one. If reportTime has both 改
@@ -136,8 +136,8 @@ Partial Public Class Form1
                                                                  oldValue = "攔截失敗"
                                                              End If
                                                          End If
-                                                         OrderStatusDataGridView.Rows(i).Cells("委託狀態O").Value = oldValue
-                                                         OrderStatusDataGridView.Rows(i).Cells("已取消口數O").Value = cancelQty.ToString       ' 新增：設定已取消口數
+                                                         OrderStatusDataGridView.Rows(i).Cells("委託回報O").Value = oldValue
+                                                         OrderStatusDataGridView.Rows(i).Cells("取消量O").Value = cancelQty.ToString       ' 新增：設定已取消口數
                                                          ' When the original quantity is 0, the cancelled
                                                          ' quantity is written into 委託量O as the order
                                                          ' quantity.

@@ -5,11 +5,10 @@ namespace Smart
 {
     public partial class TaiFexCom
     {
-        /// <summary>Connect and login in one call; replies come as Connect's status and Login2's P001503.</summary>
+        /// <summary>Connect and login in one call, as the 3-argument LoginDirect: report topics and their recovery as the Auto* flags ask.</summary>
         public void LoginDirect(string host, ushort port, string id, string pwd, char c)
         {
-            Connect(host, port, 0);
-            Login2(id, pwd, c);
+            StartLogin(host, port, id, pwd);
         }
 
         public long RetivePositionSum(string brokerId, string account) { return NoPermission; }
