@@ -107,7 +107,7 @@ Public Class OrderTests
         f.Hide()
     End Sub
 
-    <Fact(Skip:="needs CP_Check (quotes issue) and 虛擬帳務計算 (accounts issue)")>
+    <Fact(Skip:="needs 虛擬帳務計算 (accounts issue)")>
     Public Sub SimTimerFillsSimulatedOrdersAgainstTheQuotesAnd全部平倉ClosesThem()
         Dim f As Form1 = Simulated(Start(New Form1()))
         Dim rod As String = SimOrder(f, "B", 2, 100, "R", "手動下單")
@@ -151,14 +151,27 @@ Public Class OrderTests
     End Sub
 
     ''' <summary>
-    ''' 刪/量/價 of a simulated order open 減量Form and 改價Form on the running window (the default
-    ''' Form1, as the program starts it).
+    ''' A manual simulated order (送出); its 刪/量/價 open 減量Form and 改價Form on the running
+    ''' window (the default Form1, as the program starts it).
     ''' </summary>
     <Fact>
     Public Sub GridButtonsReduceRepriceAndCancelASimulatedOrder()
         Dim forms = Type.GetType("teldezo.My.MyProject, teldezo").GetProperty("Forms", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)
         Dim f As Form1 = Simulated(Start(CType(forms.GetType().GetProperty("Form1").GetValue(forms), Form1)))
-        Dim no As String = SimOrder(f, "S", 3, 120, "R", "手動下單")
+        ' 送出 on the 報價 tab: the code's quotes price it at the chosen level, then 120 by hand.
+        Dim calls = M(Of ComboBox)(f, "HandCallSymbolComboBox")
+        If Not calls.Items.Contains(Code) Then calls.Items.Add(Code)
+        M(Of ComboBox)(f, "HandBSComboBox").SelectedItem = "SELL"
+        M(Of ComboBox)(f, "HandCPComboBox").SelectedItem = "CALL"
+        calls.SelectedItem = Code
+        Dim price = M(Of NumericUpDown)(f, "HandPriceNumericUpDown")
+        Assert.Equal(Module1.CheckOPOrderPrice("S", Code, M(Of ComboBox)(f, "HandFlagComboBox").Text), CDbl(price.Value))
+        price.Value = 120
+        M(Of NumericUpDown)(f, "HandQtyNumericUpDown").Value = 3
+        M(Of Button)(f, "HandOrderButton").PerformClick()
+        Dim no As String = Orders(f).Keys.Last()
+        Pump(Function() Row(f, no) IsNot Nothing, "row of " & no)
+        Assert.Equal({"手動下單", "S", "C", Code, "120", "3"}, {"下單者O", "買賣O", "買賣權O", "代碼O", "委託價O", "委託量O"}.Select(Function(c) Cell(Row(f, no), c)))
         Dim click = Sub(column As Integer) Run(f, "OrderStatusDataGridView_CellContentClick", Nothing, New DataGridViewCellEventArgs(column, Row(f, no).Index))
 
         click(1)
@@ -192,7 +205,7 @@ Public Class OrderTests
     ''' Real orders go to the broker stand-in; its acknowledgement maps the order to its placer and
     ''' the order, cut, price-change, fill and cancel reports come back into the grid.
     ''' </summary>
-    <Fact(Skip:="needs CP_Check (quotes issue) and 實際帳務計算 (accounts issue)")>
+    <Fact>
     Public Sub RealOrdersReachTheBrokerAndTheirReportsTheGrid()
         Dim f As Form1 = LoggedIn()
         Dim placed = Function(source As String) Rows(f).FirstOrDefault(Function(r) Cell(r, "下單者O") = source)
