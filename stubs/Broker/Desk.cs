@@ -76,7 +76,7 @@ namespace Smart
         /// <summary>Reads a domestic full symbol back into its legs (see GenFutSymbol/GenOptSymbol/GenOptDoubleSymbol); null when it names no product.</summary>
         internal static List<SimLeg> ParseDomestic(string symbol, SIDE_FLAG side)
         {
-            string[] parts = (symbol ?? "").Trim().ToUpperInvariant().Split('/');
+            string[] parts = (TaiFexCom.SpreadSymbol(symbol, side) ?? "").Trim().ToUpperInvariant().Split('/');
             if (parts.Length > 2) return null;
             bool km = parts[0].Length > 5 && parts[0].Substring(0, 5).All(char.IsLetter);
             string com = parts[0].Substring(0, Math.Min(parts[0].Length, km ? 5 : 3));

@@ -202,8 +202,9 @@ Public Class OrderTests
     End Sub
 
     ''' <summary>
-    ''' Real orders go to the broker stand-in; its acknowledgement maps the order to its placer and
-    ''' the order, cut, price-change, fill and cancel reports come back into the grid.
+    ''' Real orders, single or combined, go to the broker stand-in; its acknowledgement maps the
+    ''' order to its placer and the order, cut, price-change, fill and cancel reports come back into
+    ''' the grid.
     ''' </summary>
     <Fact>
     Public Sub RealOrdersReachTheBrokerAndTheirReportsTheGrid()
@@ -227,6 +228,10 @@ Public Class OrderTests
         f.Delete(rest, "刪單測試")
         Pump(Function() Cell(Row(f, rest), "委託回報O") = "刪單成功", "cancel report")
         Assert.Equal({"", "1"}, {"刪O", "取消量O"}.Select(Function(c) Cell(Row(f, rest), c)))
+
+        ' A combination in 002's code (two calls bought together) fills as one order.
+        f.Order(True, "B", 1, "C", "17000", 99999, "R", Code & ":17100" & Mid(Code, 9), "組合單")
+        Pump(Function() placed("組合單") IsNot Nothing AndAlso Cell(placed("組合單"), "成交量O") = "1", "combination fill")
 
         ' The next login recovers the day's reports into its grid as 回補.
         Dim again As Form1 = LoggedIn()
