@@ -62,6 +62,48 @@ Public Class StrategyTests
     End Sub
 
     ''' <summary>
+    ''' Sets tab controls as a user would: NumericUpDown values, CheckBox/RadioButton states, texts.
+    ''' </summary>
+    Shared Sub Ctl(ParamArray pairs As Object())
+        For i As Integer = 0 To pairs.Length - 1 Step 2
+            Dim c As Object = StartupTests.Member(Of Object)(f, CStr(pairs(i)))
+            If TypeOf c Is NumericUpDown Then
+                c.Value = CDec(pairs(i + 1))
+            ElseIf TypeOf pairs(i + 1) Is Boolean Then
+                c.Checked = pairs(i + 1)
+            Else
+                c.Text = CStr(pairs(i + 1))
+            End If
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' The orders act sends (simulated, so into OrderNo_Dic) as "source bs+qty code @price rif".
+    ''' </summary>
+    Shared Function Placed(act As Action) As String()
+        Dim d = StartupTests.Member(Of Dictionary(Of String, Form1.OrderNoDicClass))(f, "OrderNo_Dic")
+        d.Clear()
+        act()
+        Return d.Values.Select(Function(o) o.Source & " " & o.bs & o.qty & " " & o.symbolCode & " @" & o.p & " " & o.RIF).ToArray()
+    End Function
+
+    ''' <summary>
+    ''' The chain in simulated trading with 5,000,000 free in the simulated account.
+    ''' </summary>
+    Shared Function Sim() As Form1
+        Chain()
+        StartupTests.Member(Of CheckBox)(f, "SimOrderCheckBox").Checked = True
+        f.虛擬checkbox = True
+        Module2.虛擬帳務.可動用金額 = 5000000
+        Module2.虛擬帳務.權益總值 = 5000000
+        Return f
+    End Function
+
+    Shared Sub SetField(o As Object, name As String, value As Object)
+        o.GetType().GetField(name, Any).SetValue(o, value)
+    End Sub
+
+    ''' <summary>
     ''' Points walk in from the far out-of-the-money end; 檔位 counts from the at-the-money strike and
     ''' stops at the chain's ends; held strikes are found from in the money out, by side and range.
     ''' </summary>
@@ -156,5 +198,266 @@ Public Class StrategyTests
         Assert.Equal("B,1,P,16800,12,R," & P(16800), Run("BSOP_M1", P(17000), "往價外2檔", "B", 1, "立即成交價"))
         Assert.Equal("B,1,P,16900,28,R," & P(16900), Run("BSOP_M2", P(16900), "B", 1, "不二價"))
         Assert.Equal("S,2,C,17100,110,R," & C(17100), Run("BSOP_CP1", "S", "C", "價外1檔", "立即成交價", 2, 100, False, False, 0, 0, 0, 0))
+    End Sub
+
+    ''' <summary>
+    ''' Call總點數管控 (全階段): the call points above 大於1 buy the call one out and sell the one two
+    ''' further; as a combination both go as one IOC spread on the sell side.
+    ''' </summary>
+    <Fact>
+    Public Sub CallTotalPointsOrdersBothLegsOrTheSpread()
+        Sim()
+        Ctl("Call總點數全階段RadioButton", True, "Call總點數保證金不足CheckBox", False, "Call總點數點數小移檔RadioButton", True, "Call總點數新賣點數小NumericUpDown", 0, "Call總點數智能dNumericUpDown", 0,
+            "Call總點數大於1點數NumericUpDown", 100, "Call總點數大於2點數NumericUpDown", 9999, "Call總點數小於1點數NumericUpDown", 0, "Call總點數小於2點數NumericUpDown", 0,
+            "Call總點數大於1秒數NumericUpDown", 0, "Call總點數大於1操作ComboBox", "BUY CALL", "Call總點數大於1口數NumericUpDown", 1, "Call總點數大於1檔位ComboBox", "價外1檔",
+            "Call總點數大於1價位ComboBox", "立即成交價", "Call總點數大於1操作2ComboBox", "SELL CALL", "Call總點數大於1口數2NumericUpDown", 1, "Call總點數大於1檔位2ComboBox", "往價外2檔",
+            "Call總點數大於1價位2ComboBox", "不二價", "Call總點數大於1複合單CheckBox", False, "Call總點數大於1優先平價內CheckBox", False)
+        f.Call總點數參數Save("")
+        Assert.Equal({"Call總點數管控_大1a B1 " & C(17200) & " @64 R", "Call總點數管控_大1b S1 " & C(17400) & " @13 R"}, Placed(Sub() f.Call總點數管控sub(150)))
+        Ctl("Call總點數大於1複合單CheckBox", True)
+        f.Call總點數參數Save("")
+        Assert.Equal({"Call總點數管控_大1ab S1 TXO17200/17400L5 @-53 I"}, Placed(Sub() f.Call總點數管控sub(150)))
+    End Sub
+
+    ''' <summary>
+    ''' Put總點數管控: put points below 小於1 sell the put two out, moved in to 17000 whose bid
+    ''' reaches 新賣點數小 50.
+    ''' </summary>
+    <Fact>
+    Public Sub PutTotalPointsSellsWhereTheBidIsEnough()
+        Sim()
+        Ctl("Put總點數全階段RadioButton", True, "Put總點數保證金不足CheckBox", False, "Put總點數點數小移檔RadioButton", True, "Put總點數新賣點數小NumericUpDown", 50, "Put總點數智能dNumericUpDown", 0,
+            "Put總點數大於1點數NumericUpDown", 9999, "Put總點數大於2點數NumericUpDown", 9999, "Put總點數小於1點數NumericUpDown", 200, "Put總點數小於2點數NumericUpDown", 0,
+            "Put總點數小於1秒數NumericUpDown", 0, "Put總點數小於1操作ComboBox", "SELL PUT", "Put總點數小於1口數NumericUpDown", 2, "Put總點數小於1檔位ComboBox", "價外2檔",
+            "Put總點數小於1價位ComboBox", "立即成交價", "Put總點數小於1口數2NumericUpDown", 0, "Put總點數小於1複合單CheckBox", False, "Put總點數小於1優先平價內CheckBox", False)
+        f.Put總點數參數Save("")
+        Assert.Equal({"Put總點數管控_小1a S2 " & P(17000) & " @58 R"}, Placed(Sub() f.Put總點數管控sub(150)))
+    End Sub
+
+    ''' <summary>
+    ''' 保證金回收 (just after a combine, margin short): buys the call one step out from the
+    ''' farthest whose bid is above 50.
+    ''' </summary>
+    <Fact>
+    Public Sub MarginRecycleBuysFarOut()
+        Sim()
+        Module2.虛擬帳務.可動用金額 = 50000
+        SetField(f, "最後組拆時間", Now)
+        SetField(f, "組拆後查帳務後尚未成交", True)
+        For Each s In {"Call大2", "Call大3", "Put大1", "Put大2", "Put大3"}
+            Ctl("保證金回收" & s & "CheckBox", False)
+        Next
+        Ctl("保證金回收智能下單CheckBox", False, "保證金回收Call大1CheckBox", True, "保證金回收Call大1點數NumericUpDown", 50, "保證金回收Call大1檔位ComboBox", "往價外1檔",
+            "保證金回收Call大1價位ComboBox", "立即成交價", "保證金回收Call大1口數NumericUpDown", 1, "保證金回收Call大1秒數NumericUpDown", 0, "保證金回收不下總量低於NumericUpDown", 1,
+            "保證金回收餘額低於RadioButton", True, "保證金回收餘額低於NumericUpDown", 100000, "保證金回收停買CallCheckBox", False)
+        f.保證金回收參數Save("")
+        Assert.Equal({"保證金回收_Call大1 B1 " & C(17300) & " @32 R"}, Placed(Sub() f.保證金回收sub(5, 0, 5, 0)))
+    End Sub
+
+    ''' <summary>
+    ''' 保證金回收2: buys the put at its 檔位.
+    ''' </summary>
+    <Fact>
+    Public Sub MarginRecycle2BuysAtItsStrike()
+        Sim()
+        Module2.虛擬帳務.可動用金額 = 50000
+        SetField(f, "最後組拆時間", Now)
+        SetField(f, "組拆後查帳務後尚未成交", True)
+        Ctl("保證金回收2智能下單CheckBox", False, "保證金回收2Call尋找CheckBox", False, "保證金回收2Put尋找CheckBox", True, "保證金回收2Put尋找檔位ComboBox", "價外2檔",
+            "保證金回收2Put尋找價位ComboBox", "中間偏易價", "保證金回收2Put尋找口數NumericUpDown", 3, "保證金回收2Put尋找秒數NumericUpDown", 1, "保證金回收2不下總量低於NumericUpDown", 1,
+            "保證金回收2餘額低於RadioButton", True, "保證金回收2餘額低於NumericUpDown", 100000, "保證金回收2停買PutCheckBox", False)
+        f.保證金回收2參數Save("")
+        Assert.Equal({"保證金回收2_Put尋找 B3 " & P(16900) & " @29 R"}, Placed(Sub() f.保證金回收2sub(5, 0, 5, 0)))
+    End Sub
+
+    ''' <summary>
+    ''' C/P比值平衡法 (全階段): a call share below band 1 sells a call and buys a put.
+    ''' </summary>
+    <Fact>
+    Public Sub CallPutRatioSellsCallsAndBuysPutsBelowTheBand()
+        Sim()
+        Ctl("CP比值平衡法全階段RadioButton", True, "CP比值平衡法口數失衡CheckBox", False, "CP比值平衡法保證金不足錢RadioButton", True, "CP比值平衡法保證金不足錢NumericUpDown", 0,
+            "CP比值平衡法下單間距秒數NumericUpDown", 10, "CP比值平衡法新賣點數小NumericUpDown", 1, "CP比值平衡法不下總量低於NumericUpDown", 0, "CP比值平衡法智能移檔RadioButton", False,
+            "CP比值平衡法不介於1下限NumericUpDown", 0.4, "CP比值平衡法不介於1上限NumericUpDown", 0.6, "CP比值平衡法不介於1檔位aComboBox", "價外1檔", "CP比值平衡法不介於1價位aComboBox", "立即成交價",
+            "CP比值平衡法不介於1口數aNumericUpDown", 1, "CP比值平衡法不介於1檔位bComboBox", "價外2檔", "CP比值平衡法不介於1價位bComboBox", "立即成交價", "CP比值平衡法不介於1口數bNumericUpDown", 1,
+            "CP比值平衡法不介於1優先平價內CheckBox", False, "CP比值平衡法不介於2下限NumericUpDown", 0, "CP比值平衡法不介於2上限NumericUpDown", 1, "CP比值平衡法不介於3下限NumericUpDown", 0, "CP比值平衡法不介於3上限NumericUpDown", 1)
+        f.CP比值平衡法參數Save("")
+        StartupTests.Member(Of Object)(f, "CP比值平衡法").委託時間_不介於1 = Now.AddSeconds(-11)
+        Assert.Equal({"CP比值平衡法_不介於1 S1 " & C(17200) & " @62 R", "CP比值平衡法_不介於1 B1 " & P(16900) & " @30 R"}, Placed(Sub() f.CP比值平衡法sub(0.3D, 100, 200)))
+    End Sub
+
+    ''' <summary>
+    ''' 雙賣建倉 (立即啟動): the side with fewer points sells its least-held strike between the bounds;
+    ''' its timer cancels the order once stale (in a session); 立即啟動 with the switch on turns the
+    ''' other strategies off.
+    ''' </summary>
+    <Fact>
+    Public Sub BothSellOpenSellsTheLeastHeldAndCancelsAndClosesTheOthers()
+        Sim()
+        Ctl("雙賣建倉總開關CheckBox", False, "雙賣建倉下限點數RadioButton", True, "雙賣建倉下限點數NumericUpDown", 20, "雙賣建倉上限點數RadioButton", True, "雙賣建倉上限點數NumericUpDown", 150,
+            "雙賣建倉口數NumericUpDown", 2, "雙賣建倉秒數NumericUpDown", 5, "雙賣建倉價位ComboBox", "立即成交價", "雙賣建倉保證金不足CheckBox", False, "雙賣建倉點數均高CheckBox", False,
+            "雙賣建倉定時啟動1CheckBox", False, "雙賣建倉定時啟動2CheckBox", False, "雙賣建倉定時啟動3CheckBox", False, "雙賣建倉時間價值大於CheckBox", False, "雙賣建倉時間價值小於CheckBox", False,
+            "雙賣建倉立即啟動CheckBox", True)
+        f.雙賣建倉參數Save("")
+        Hold(C(17300), 1)
+        Dim state As Object = StartupTests.Member(Of Object)(f, "雙賣建倉")
+        state.委託時間 = Now.AddSeconds(-10)
+        Assert.Equal({"雙賣建倉 S2 " & C(17200) & " @62 R"}, Placed(Sub() f.雙賣建倉sub(100, 200)))
+
+        Dim orders = StartupTests.Member(Of Dictionary(Of String, Form1.OrderNoDicClass))(f, "OrderNo_Dic")
+        Dim no As String = orders.Keys.Single()
+        QuoteTests.WaitFor(Function() StartupTests.Member(Of DataGridView)(f, "OrderStatusDataGridView").Rows.Cast(Of DataGridViewRow)().Any(Function(r) "" & r.Cells("委託書號O").Value = no), 10)
+        state.委託時間 = Now.AddSeconds(-10)
+        Run("雙賣建倉Timer_Tick", Nothing, EventArgs.Empty)
+        Dim t As TimeSpan = Now.TimeOfDay
+        Assert.Equal(t >= New TimeSpan(8, 45, 0) AndAlso t <= New TimeSpan(13, 45, 0) OrElse t >= New TimeSpan(15, 0, 0) OrElse t <= New TimeSpan(5, 0, 0), Not orders.ContainsKey(no))
+
+        Ctl("Call總點數管控總開關CheckBox", True)
+        f.Call總點數參數Save("")
+        Ctl("雙賣建倉總開關CheckBox", True, "雙賣建倉立即啟動CheckBox", False)
+        f.雙賣建倉參數Save("")
+        Ctl("雙賣建倉立即啟動CheckBox", True)
+        Assert.False(StartupTests.Member(Of CheckBox)(f, "Call總點數管控總開關CheckBox").Checked)
+        Ctl("雙賣建倉總開關CheckBox", False, "雙賣建倉立即啟動CheckBox", False)
+        f.雙賣建倉參數Save("")
+    End Sub
+
+    ''' <summary>
+    ''' 雙買建倉: the side with more points buys back its most-held strike between the bounds.
+    ''' </summary>
+    <Fact>
+    Public Sub BothBuyOpenBuysTheMostHeld()
+        Sim()
+        Ctl("雙買建倉下限點數RadioButton", True, "雙買建倉下限點數NumericUpDown", 20, "雙買建倉上限點數RadioButton", True, "雙買建倉上限點數NumericUpDown", 150,
+            "雙買建倉口數NumericUpDown", 1, "雙買建倉秒數NumericUpDown", 3, "雙買建倉價位ComboBox", "立即成交價", "雙買建倉點數均低CheckBox", False, "雙買建倉優先平倉價內CheckBox", False,
+            "雙買建倉定時啟動1CheckBox", False, "雙買建倉定時啟動2CheckBox", False, "雙買建倉定時啟動3CheckBox", False, "雙買建倉立即啟動CheckBox", True)
+        f.雙買建倉參數Save("")
+        Hold(C(17200), 3)
+        StartupTests.Member(Of Object)(f, "雙買建倉").委託時間 = Now.AddSeconds(-10)
+        Assert.Equal({"雙買建倉 B1 " & C(17200) & " @64 R"}, Placed(Sub() f.雙買建倉sub(200, 100)))
+        Ctl("雙買建倉立即啟動CheckBox", False)
+    End Sub
+
+    ''' <summary>
+    ''' 穩步清倉: with more call points, the deepest short call (its bid above the long put's) is
+    ''' bought back, 口數 at a time.
+    ''' </summary>
+    <Fact>
+    Public Sub SteadilyCloseBuysBackTheDeepestShortCall()
+        Sim()
+        Ctl("穩步清倉價位ComboBox", "立即成交價", "穩步清倉口數NumericUpDown", 1, "穩步清倉秒數NumericUpDown", 10, "穩步清倉不處理CheckBox", False, "穩步清倉點數均低CheckBox", False,
+            "穩步清倉定時啟動1CheckBox", False, "穩步清倉定時啟動2CheckBox", False, "穩步清倉定時啟動3CheckBox", False, "穩步清倉獲利率停止CheckBox", False,
+            "穩步清倉時間價值大於CheckBox", False, "穩步清倉時間價值小於CheckBox", False, "穩步清倉立即啟動CheckBox", True)
+        f.穩步清倉參數Save("")
+        Hold(C(17000), 2, P(16900), -2)
+        StartupTests.Member(Of Object)(f, "穩步清倉").委託時間 = Now.AddSeconds(-20)
+        Assert.Equal({"穩步清倉 B1 " & C(17000) & " @172 R"}, Placed(Sub() f.穩步清倉sub(200, 100)))
+        Ctl("穩步清倉立即啟動CheckBox", False)
+    End Sub
+
+    ''' <summary>
+    ''' 指定清倉1 over the whole chain: of the deepest held call and put, the dearer is closed.
+    ''' </summary>
+    <Fact>
+    Public Sub SpecifyCloseClosesTheDearerLeg()
+        Sim()
+        Ctl("指定清倉1價位ComboBox", "立即成交價", "指定清倉1口數NumericUpDown", 1, "指定清倉1秒數NumericUpDown", 3, "指定清倉1下限檔位RadioButton", True, "指定清倉1下限檔位ComboBox", "價內4檔",
+            "指定清倉1上限檔位RadioButton", True, "指定清倉1上限檔位ComboBox", "價外4檔", "指定清倉1庫存BSComboBox", "全部庫存", "指定清倉1庫存CPComboBox", "CALL/PUT全部",
+            "指定清倉1定時啟動1CheckBox", False, "指定清倉1定時啟動2CheckBox", False, "指定清倉1定時啟動3CheckBox", False, "指定清倉1立即啟動CheckBox", True)
+        f.指定清倉參數Save("", False, 1)
+        Hold(C(17200), 3, P(17000), 1)
+        StartupTests.Member(Of Object)(f, "指定清倉1").委託時間 = Now.AddSeconds(-10)
+        Assert.Equal({"指定清倉1 B1 " & C(17200) & " @64 R"}, Placed(Sub() f.指定清倉sub(100, 100, 1)))
+        Ctl("指定清倉1立即啟動CheckBox", False)
+    End Sub
+
+    ''' <summary>
+    ''' 閃電清倉 between bid 20 and 200: every held leg in range, shorts first, each up to 口數.
+    ''' </summary>
+    <Fact>
+    Public Sub LightningCloseClosesEveryLegInRange()
+        Sim()
+        Ctl("閃電清倉價位ComboBox", "立即成交價", "閃電清倉口數NumericUpDown", 5, "閃電清倉秒數NumericUpDown", 3, "閃電清倉下限點數RadioButton", True, "閃電清倉下限點數NumericUpDown", 20,
+            "閃電清倉上限點數RadioButton", True, "閃電清倉上限點數NumericUpDown", 200, "閃電清倉庫存BSComboBox", "全部庫存", "閃電清倉庫存CPComboBox", "CALL/PUT全部", "閃電清倉AI智能CheckBox", False,
+            "閃電清倉定時啟動1CheckBox", False, "閃電清倉定時啟動2CheckBox", False, "閃電清倉定時啟動3CheckBox", False, "閃電清倉立即啟動CheckBox", True)
+        f.閃電清倉參數Save("")
+        Hold(C(17000), 2, C(16900), -1, P(16900), -2, P(17000), 1)
+        StartupTests.Member(Of Object)(f, "閃電清倉").委託時間 = Now.AddSeconds(-10)
+        Assert.Equal({"閃電清倉 B2 " & C(17000) & " @172 R", "閃電清倉 B1 " & P(17000) & " @60 R", "閃電清倉 S2 " & P(16900) & " @28 R"}, Placed(Sub() f.閃電清倉sub(0.5D)))
+        Ctl("閃電清倉立即啟動CheckBox", False)
+    End Sub
+
+    ''' <summary>
+    ''' 花式下單 and 花式下單2: a running row orders its strike, or its 檔位, on the timer.
+    ''' </summary>
+    <Fact>
+    Public Sub FlowerOrdersPlaceTheirRunningRows()
+        Sim()
+        For Each n In {"花式下單", "花式下單2"}
+            Dim o As Object = CallByName(f, n, CallType.Get)
+            o.買賣權CBList(0).Text = If(n = "花式下單", "CALL", "PUT")
+            o.買賣CBList(0).Text = If(n = "花式下單", "BUY", "SELL")
+            o.價位CBList(0).Text = "立即成交價"
+            o.口數NumUpDownList(0).Value = 1
+            o.間隔秒NumUpDownList(0).Value = 1
+            o.下單次數NumUpDownList(0).Value = 1
+            o.保證金NumUpDownList(0).Value = 0
+            If n = "花式下單" Then
+                o.履約價CBList(0).Items.Add("17200")
+                o.履約價CBList(0).Text = "17200"
+            Else
+                o.檔位CBList(0).Text = "價外1檔"
+            End If
+            Ctl(n & "總開關CheckBox", True)
+            CallByName(f, n & "參數Save", CallType.Method, "", False)
+            If o.狀態ButtonList(0).Text <> "執行中" Then Run(n & "狀態1Button_Click", o.狀態ButtonList(0), EventArgs.Empty)
+        Next
+        Assert.Equal({"花式下單-0 B1 " & C(17200) & " @64 R"}, Placed(Sub() Run("花式下單Timer_Tick", Nothing, EventArgs.Empty)))
+        Assert.Equal({"花式下單2-0 S1 " & P(17000) & " @58 R"}, Placed(Sub() Run("花式下單2Timer_Tick", Nothing, EventArgs.Empty)))
+    End Sub
+
+    ''' <summary>
+    ''' 加碼策略 (C above 振幅) and 減碼策略 (C below it): each row orders its 檔位.
+    ''' </summary>
+    <Fact>
+    Public Sub RaiseAndTrimOrderTheirRows()
+        Sim()
+        For Each n In {"加碼策略", "減碼策略"}
+            Dim o As Object = CallByName(f, n, CallType.Get)
+            For i As Integer = 1 To 9
+                o.下單次數NumUpDownList(i).Value = 0
+            Next
+            o.買賣權CBList(0).Text = If(n = "加碼策略", "PUT", "CALL")
+            o.檔位CBList(0).Text = If(n = "加碼策略", "價外1檔", "價外2檔")
+            o.買賣CBList(0).Text = If(n = "加碼策略", "SELL", "BUY")
+            o.價位CBList(0).Text = "立即成交價"
+            o.口數NumUpDownList(0).Value = 2
+            o.間隔秒NumUpDownList(0).Value = 1
+            o.下單次數NumUpDownList(0).Value = 1
+            o.保證金NumUpDownList(0).Value = 0
+            Ctl(n & "總開關CheckBox", True, n & "振幅NumericUpDown", 5, n & "C值TextBox", If(n = "加碼策略", "10", "1"))
+            CallByName(f, n & "參數Save", CallType.Method, "", False)
+        Next
+        Assert.Equal({"加碼策略-0 S2 " & P(17000) & " @58 R"}, Placed(Sub() f.加碼策略sub()))
+        Assert.Equal({"減碼策略-0 B2 " & C(17300) & " @32 R"}, Placed(Sub() f.減碼策略sub()))
+    End Sub
+
+    ''' <summary>
+    ''' 加碼策略2 sells like 雙賣建倉, 減碼策略2 buys back like 穩步清倉.
+    ''' </summary>
+    <Fact>
+    Public Sub RaiseAndTrim2SellAndBuyBack()
+        Sim()
+        For Each n In {"加碼策略2", "減碼策略2"}
+            Ctl(n & "總開關CheckBox", True, n & "振幅NumericUpDown", 5, n & "C值TextBox", If(n = "加碼策略2", "10", "1"), n & "價位ComboBox", "立即成交價", n & "口數NumericUpDown", 1,
+                n & "秒數NumericUpDown", 3)
+        Next
+        Ctl("加碼策略2下限點數RadioButton", True, "加碼策略2下限點數NumericUpDown", 20, "加碼策略2上限點數RadioButton", True, "加碼策略2上限點數NumericUpDown", 150,
+            "加碼策略2保證金不足CheckBox", False, "加碼策略2點數均高CheckBox", False, "減碼策略2點數均低CheckBox", False, "減碼策略2不處理CheckBox", False)
+        f.加碼策略2參數Save("")
+        f.減碼策略2參數Save("")
+        Assert.Equal({"加碼策略2 S1 " & C(17300) & " @30 R"}, Placed(Sub() f.加碼策略2sub(100, 200)))
+        Hold(C(17000), 2)
+        Assert.Equal({"減碼策略2 B1 " & C(17000) & " @172 R"}, Placed(Sub() f.減碼策略2sub(200, 100)))
     End Sub
 End Class
