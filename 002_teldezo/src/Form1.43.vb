@@ -359,10 +359,12 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Cross-checks simulated positions against Symbol MyOI. Sells count positive and buys
-    ''' negative, and leg 2 counts only for combination rows.
+    ''' Cross-checks the positions of the current mode's book (the simulated one, or the broker's
+    ''' in real trading) against Symbol MyOI. Sells count positive and buys negative, and leg 2
+    ''' counts only for combination rows.
     ''' </summary>
     Public Sub 檢查部位是否一致()
+        Dim 虛擬帳務 As 帳務Class = If(虛擬checkbox, Module2.虛擬帳務, 實際帳務)
 
         '新增一個Dictionary()，Key是完整代碼，Value是由我的部位計算出來的口數合。
         Dim 我的部位FuturesMyOI As New Dictionary(Of String, Integer)

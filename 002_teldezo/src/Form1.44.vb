@@ -227,11 +227,11 @@ Partial Public Class Form1
                                               ' Any other value, including empty, is added to the
                                               ' buy side.
                                               If 多空 = "空單" Then
-                                                  彙總.OI_SEC = 彙總.OI_SEC + 口數
                                                   彙總.ave_price_SEC = ((彙總.ave_price_SEC * 彙總.OI_SEC) + (現有權利金 * 口數)) / (彙總.OI_SEC + 口數)
+                                                  彙總.OI_SEC = 彙總.OI_SEC + 口數
                                               Else
-                                                  彙總.OI_BUY = 彙總.OI_BUY + 口數
                                                   彙總.ave_price_BUY = ((彙總.ave_price_BUY * 彙總.OI_BUY) + (現有權利金 * 口數)) / (彙總.OI_BUY + 口數)
+                                                  彙總.OI_BUY = 彙總.OI_BUY + 口數
                                               End If
 
                                               部位彙總(商品代碼) = 彙總
@@ -246,11 +246,11 @@ Partial Public Class Form1
                                                   .ave_price_SEC = 0
                                               End With
                                               If 多空 = "空單" Then
-                                                  新彙總.OI_SEC = 新彙總.OI_SEC + 口數
                                                   新彙總.ave_price_SEC = ((新彙總.ave_price_SEC * 新彙總.OI_SEC) + (現有權利金 * 口數)) / (新彙總.OI_SEC + 口數)
+                                                  新彙總.OI_SEC = 新彙總.OI_SEC + 口數
                                               Else
-                                                  新彙總.OI_BUY = 新彙總.OI_BUY + 口數
                                                   新彙總.ave_price_BUY = ((新彙總.ave_price_BUY * 新彙總.OI_BUY) + (現有權利金 * 口數)) / (新彙總.OI_BUY + 口數)
+                                                  新彙總.OI_BUY = 新彙總.OI_BUY + 口數
                                               End If
                                               部位彙總.Add(商品代碼, 新彙總)
                                           End If
@@ -265,7 +265,6 @@ Partial Public Class Form1
                                               Dim 彙總 As symbol_OI_Class = 部位彙總(C月份代碼)
                                               Me.DataGridView1.Rows(a).Cells("在倉買Call").Value = 彙總.OI_BUY
                                               Me.DataGridView1.Rows(a).Cells("在倉買Call成本").Value = 彙總.ave_price_BUY.ToString("0.00")
-                                              部位彙總.Remove(C月份代碼)
                                           Else
                                               ' With no held position the cells are set to empty
                                               ' text, not 0, so they show blank.
@@ -286,7 +285,6 @@ Partial Public Class Form1
                                               Dim 彙總 As symbol_OI_Class = 部位彙總(P月份代碼)
                                               Me.DataGridView1.Rows(a).Cells("在倉買Put").Value = 彙總.OI_BUY
                                               Me.DataGridView1.Rows(a).Cells("在倉買Put成本").Value = 彙總.ave_price_BUY.ToString("0.00")
-                                              部位彙總.Remove(P月份代碼)
                                           Else
                                               Me.DataGridView1.Rows(a).Cells("在倉買Put").Value = ""
                                               Me.DataGridView1.Rows(a).Cells("在倉買Put成本").Value = ""

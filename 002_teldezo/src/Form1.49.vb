@@ -53,7 +53,23 @@ Partial Public Class Form1
         ' With the example above this gives "1;C001508741;" followed by the contract.
         TEXT7str = Trim(xx(3)) & ";" & Trim(xx(0)) & ";" & 選擇的契約 '買幾口;C001508741
         '開始計算庫存
-        Dim x_帳務 As New 帳務Class
+        在倉部位表格2更新(If(虛擬checkbox, 虛擬帳務, 實際帳務))
+
+        ' This holds the order thread, 10 seconds per check, until 金鑰_IC turns False, so nothing
+        ' after it runs before then; if the flag stays True, the loop never ends.
+        Do While (金鑰_IC = True) '測試中
+            Me.writeLog("金鑰_IC = True 測試完成中...")
+            Thread.Sleep(10000)
+        Loop
+
+        writeLog("準備送出委託指令", False)
+
+    End Sub
+
+    ''' <summary>
+    ''' DataGridView2 (在倉部位): one row per strike with the book's call and put lots and their average price.
+    ''' </summary>
+    Public Sub 在倉部位表格2更新(x_帳務 As 帳務Class)
         Dim oi_symbol As New Dictionary(Of String, symbol_OI_Class)
         ' Invoke runs the table rebuild on the UI thread and blocks this thread until it finishes.
         Me.Invoke(Sub()
@@ -174,16 +190,6 @@ Partial Public Class Form1
 
                       Me.writeLog("在倉部位表格更新完成", False)
                   End Sub)
-
-        ' This holds the order thread, 10 seconds per check, until 金鑰_IC turns False, so nothing
-        ' after it runs before then; if the flag stays True, the loop never ends.
-        Do While (金鑰_IC = True) '測試中
-            Me.writeLog("金鑰_IC = True 測試完成中...")
-            Thread.Sleep(10000)
-        Loop
-
-        writeLog("準備送出委託指令", False)
-
     End Sub
 
     Private Sub SendTelegram(sendstr As String)

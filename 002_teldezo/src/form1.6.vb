@@ -147,7 +147,7 @@ Partial Public Class Form1
                                                          End If
                                                          ' 更新成交價
                                                          OrderStatusDataGridView.Rows(i).Cells("成交價O").Value = DealPrice
-
+                                                         If 回補 = False Then 產出成交回報(i)
 
                                                      End Sub))
     End Sub
@@ -392,19 +392,19 @@ Partial Public Class Form1
                 End Using
                 writeLog("讀取虛擬部位:" & vbCrLf & 暫存字串)
                 ' Holdings are summed per full symbol code. A sell adds its quantity to MYOI and
-                ' MYOI_S, and a buy subtracts from MYOI and adds to MYOI_B. For example, s 3 plus
-                ' b 1 on the same code gives MYOI=2, MYOI_S=3, MYOI_B=1. Only lowercase "s" and
-                ' "b" count, and the second leg is counted only when 組合單Bool is True.
+                ' MYOI_S, and a buy subtracts from MYOI and adds to MYOI_B. For example, S 3 plus
+                ' B 1 on the same code gives MYOI=2, MYOI_S=3, MYOI_B=1. The second leg is counted
+                ' only when 組合單Bool is True.
                 For index As Integer = 0 To 虛擬帳務.我的部位DetailList.Count - 1
                     Dim getkey As String = 虛擬帳務.我的部位DetailList(index).完整代碼1
                     If Not LoadMyOI_Dic.ContainsKey(getkey) Then
                         Dim value As New loadMyOI_Class
                         LoadMyOI_Dic.Add(getkey, value)
                     End If
-                    If 虛擬帳務.我的部位DetailList(index).買賣1 = "s" Then
+                    If 虛擬帳務.我的部位DetailList(index).買賣1 = "S" Then
                         LoadMyOI_Dic(getkey).MYOI += 虛擬帳務.我的部位DetailList(index).口數1
                         LoadMyOI_Dic(getkey).MYOI_S += 虛擬帳務.我的部位DetailList(index).口數1
-                    ElseIf 虛擬帳務.我的部位DetailList(index).買賣1 = "b" Then
+                    ElseIf 虛擬帳務.我的部位DetailList(index).買賣1 = "B" Then
                         LoadMyOI_Dic(getkey).MYOI += 虛擬帳務.我的部位DetailList(index).口數1 * -1
                         LoadMyOI_Dic(getkey).MYOI_B += 虛擬帳務.我的部位DetailList(index).口數1
                     End If
@@ -414,10 +414,10 @@ Partial Public Class Form1
                             Dim value As New loadMyOI_Class
                             LoadMyOI_Dic.Add(getkey, value)
                         End If
-                        If 虛擬帳務.我的部位DetailList(index).買賣2 = "s" Then
+                        If 虛擬帳務.我的部位DetailList(index).買賣2 = "S" Then
                             LoadMyOI_Dic(getkey).MYOI += 虛擬帳務.我的部位DetailList(index).口數2
                             LoadMyOI_Dic(getkey).MYOI_S += 虛擬帳務.我的部位DetailList(index).口數2
-                        ElseIf 虛擬帳務.我的部位DetailList(index).買賣2 = "b" Then
+                        ElseIf 虛擬帳務.我的部位DetailList(index).買賣2 = "B" Then
                             LoadMyOI_Dic(getkey).MYOI += 虛擬帳務.我的部位DetailList(index).口數2 * -1
                             LoadMyOI_Dic(getkey).MYOI_B += 虛擬帳務.我的部位DetailList(index).口數2
                         End If

@@ -11,7 +11,8 @@ namespace Smart
             StartLogin(host, port, id, pwd);
         }
 
-        public long RetivePositionSum(string brokerId, string account) { return NoPermission; }
-        public long RetivePositionDetail(string brokerId, string account) { return NoPermission; }
+        /// <summary>002's position queries: the domestic market ("I") of every trader of the account, answered as P001616 and P001618.</summary>
+        public long RetivePositionSum(string brokerId, string account) { return RetrivePositionSum("I", brokerId, account, "", ""); }
+        public long RetivePositionDetail(string brokerId, string account) { return RetrivePositionDetail("I", brokerId, account, "", ""); }
     }
 }
