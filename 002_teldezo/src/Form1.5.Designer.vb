@@ -489,6 +489,11 @@ Partial Class Form1
         Me.DataGridView1.AllowUserToDeleteRows = False
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.OI_C, Me.點數_C, Me.價值_C, Me.Delta總點數_C, Me.Delta_C, Me.口數_C, Me.買進_C, Me.賣出_C, Me.成交_C, Me.漲跌_C, Me.漲跌幅_C, Me.總量_C, Me.履約價, Me.總量_P, Me.漲跌幅_P, Me.漲跌_P, Me.成交_P, Me.賣出_P, Me.買進_P, Me.口數_P, Me.Delta_P, Me.Delta總點數_P, Me.價值_P, Me.點數_P, Me.OI_P, Me.代碼_C, Me.代碼_P})
+        ' The 在倉 columns 在倉部位表格更新 fills (lots held and their average price per side): the calls' at the left edge, the puts' at the right.
+        For Each n As String In {"在倉賣Call成本", "在倉賣Call", "在倉買Call成本", "在倉買Call", "在倉買Put", "在倉買Put成本", "在倉賣Put", "在倉賣Put成本"}
+            Dim c As New System.Windows.Forms.DataGridViewTextBoxColumn With {.Name = n, .HeaderText = n.Replace("在倉", ""), .Width = 55, .ReadOnly = True, .SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable}
+            If n.Contains("Call") Then Me.DataGridView1.Columns.Insert(0, c) Else Me.DataGridView1.Columns.Add(c)
+        Next
         DataGridViewCellStyle1.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
         DataGridViewCellStyle1.BackColor = System.Drawing.Color.Black
         DataGridViewCellStyle1.Font = New System.Drawing.Font("Times New Roman", 10.2!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))

@@ -199,7 +199,8 @@ Partial Public Class Form1
     End Sub
 
     Private Sub 執行組單周期Timer_Tick(sender As Object, e As EventArgs) Handles 執行組單周期Timer.Tick
-        ' 僅日盤執行: the day session, 08:45:00 to 13:45:00.
+        ' Like the strategies, only after the warm-up; 僅日盤執行: the day session, 08:45:00 to 13:45:00.
+        If Not 設定.達到暖機時間 Then Exit Sub
         If 執行組單周期ComboBox.Text = "僅日盤執行" AndAlso (TimeValue(Now.ToString("HH:mm:ss")) < TimeValue("08:45:00") OrElse TimeValue(Now.ToString("HH:mm:ss")) > TimeValue("13:45:00")) Then Exit Sub
         執行組拆(False)
     End Sub
