@@ -46,10 +46,11 @@ Partial Public Class Form1
     ''' <summary>
     ''' Cancels an order: a simulated one leaves OrderNo_Dic at once; a real one is sent to the
     ''' broker, at most three times, and its row shows 正在刪 until the cancel report comes back.
+    ''' An order unknown or filled whole gets no cancel.
     ''' </summary>
     Public Sub Delete(orderNo As String, source As String)
         writeLog("Delete 單號=" & orderNo & " source=" & source, True)
-        If Not OrderNo_Dic.ContainsKey(orderNo) Then
+        If Not OrderNo_Dic.ContainsKey(orderNo) OrElse (OrderNo_Dic(orderNo).dealQty > 0 AndAlso OrderNo_Dic(orderNo).leaveQty = 0) Then
             ShowOrderNotDeleted(orderNo, False)
             Exit Sub
         End If

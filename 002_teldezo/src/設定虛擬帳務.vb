@@ -13,6 +13,7 @@ Public Class 設定虛擬帳務
     Public Sub New()
         Text = "設定虛擬帳務"
         ClientSize = New Size(300, 200)
+        StartPosition = FormStartPosition.CenterScreen
         Controls.AddRange({New Label With {.Text = "起始資金", .Location = New Point(12, 15), .AutoSize = True}, 起始資金NumericUpDown,
                            New Label With {.Text = "A值", .Location = New Point(12, 45), .AutoSize = True}, A值NumericUpDown,
                            New Label With {.Text = "B值", .Location = New Point(12, 75), .AutoSize = True}, B值NumericUpDown,

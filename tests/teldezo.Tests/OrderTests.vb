@@ -221,6 +221,9 @@ Public Class OrderTests
         f.改單(no, False, 99999)
         Pump(Function() Cell(Row(f, no), "成交量O") = "1", "fill report")
         Assert.Equal("99999", Cell(Row(f, no), "委託價O"))
+        ' A filled order gets no cancel: its buttons go.
+        f.Delete(no, "手動下單")
+        Assert.Equal({"", "1", "程式刪單時，找不到這筆委託單號詳細資料"}, {"刪O", "取消量O", "委託回報O"}.Select(Function(c) Cell(Row(f, no), c)))
 
         f.Order(True, "S", 1, "C", "17000", 99999, "R", Code, "刪單測試")
         Pump(Function() placed("刪單測試") IsNot Nothing, "order report")
