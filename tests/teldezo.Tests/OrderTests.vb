@@ -86,28 +86,33 @@ Public Class OrderTests
 
     ''' <summary>
     ''' The start-up's own login (繼續登入, past the quote connection) with the account chosen; the
-    ''' recovery of its reports has ended.
+    ''' recovery of its reports has ended. An ID of its own keeps these fills out of other tests'
+    ''' books.
     ''' </summary>
     Shared Function LoggedIn() As Form1
         Dim f As Form1 = Start(New Form1())
-        Module1.凱基分公司 = "F004001"
-        Module1.凱基帳號 = "0001234"
+        Module1.凱基身分證 = "A1234567"
+        Module1.凱基密碼 = "Pass5678"
+        Module1.凱基分公司 = "F004002"
+        Module1.凱基帳號 = "0007654"
         GetType(Form1).GetField("凱基報價連線成功", Any).SetValue(f, True)
         f.繼續登入()
         M(Of CheckBox)(f, "SimOrderCheckBox").Checked = False
         M(Of Timer)(f, "ReadyTimer").Enabled = False
         Dim done = M(Of Dictionary(Of String, Boolean))(f, "凱基委託回報回補結束_dic")
-        Pump(Function() done.ContainsKey("0001234") AndAlso done("0001234"), "recovery end")
+        Pump(Function() done.ContainsKey("0007654") AndAlso done("0007654"), "recovery end")
         Return f
     End Function
 
     Shared Sub LogOut(f As Form1)
         Dim com As Object = M(Of Object)(f, "tfcom")
         com.Logout()
+        Module1.凱基分公司 = ""
+        Module1.凱基帳號 = ""
         f.Hide()
     End Sub
 
-    <Fact(Skip:="needs 虛擬帳務計算 (accounts issue)")>
+    <Fact>
     Public Sub SimTimerFillsSimulatedOrdersAgainstTheQuotesAnd全部平倉ClosesThem()
         Dim f As Form1 = Simulated(Start(New Form1()))
         Dim rod As String = SimOrder(f, "B", 2, 100, "R", "手動下單")
@@ -247,7 +252,7 @@ Public Class OrderTests
     ''' <summary>
     ''' 虛擬結算 closes each simulated leg at its value at the index.
     ''' </summary>
-    <Fact(Skip:="needs 虛擬帳務計算 (accounts issue)")>
+    <Fact>
     Public Sub SettlementClosesTheSimulatedBookAtTheIndex()
         Dim f As Form1 = Start(New Form1())
         虛擬帳務.我的部位DetailList.Add(New 我的部位Class With {.完整代碼1 = Code, .CP1 = "C", .履約價1 = 17000, .買賣1 = "B", .口數1 = 2, .虛擬成交價1 = 150})
