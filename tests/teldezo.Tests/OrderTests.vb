@@ -149,6 +149,7 @@ Public Class OrderTests
         Dim close As String = Orders(f).Keys.Single()
         Assert.Equal({"S", "2", "手動下單-全平"}, {Orders(f)(close).bs, Orders(f)(close).qty.ToString(), Orders(f)(close).Source})
         Run(f, "SimTimer_Tick", Nothing, EventArgs.Empty)
+        Pump(Function() Row(f, close) IsNot Nothing AndAlso Cell(Row(f, close), "成交量O") = "2", "row of the close, filled at once")
         Assert.Equal(0, 虛擬帳務.我的部位DetailList.Sum(Function(p) p.口數1))
         Assert.Equal(50, 虛擬帳務.平倉損益)
         Assert.Equal(0, Symbol(Code).MyOI)
