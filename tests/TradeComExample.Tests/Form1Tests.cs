@@ -323,6 +323,7 @@ namespace TradeComExample.Tests
             Assert.Equal(new[] { "TXFL6", "S", "TXFC7", "B" }, new[] { fill[17], fill[20], fill[21], fill[24] });
             Assert.Equal(decimal.Parse(fill[22]) - decimal.Parse(fill[18]), decimal.Parse(fill[12]));
 
+            Ctl<DataGridView>("dgv2010").Rows.Clear();
             Ctl<RadioButton>("rbSingle").Checked = true;
             Ctl<ComboBox>("cbROD").Text = "IOC";
             Order(0, 0, "TXF", "202612", price: "1");
