@@ -15,11 +15,15 @@ Public Class StrategyTests
 
     ''' <summary>
     ''' A chain of seven strikes 16800-17400, at the money at 17100 (index 3), asks 2 above the bids,
-    ''' 500 lots traded each, no positions.
+    ''' 500 lots traded each, no positions (no saved book loaded).
     ''' </summary>
     Shared Function Chain() As Form1
         If f Is Nothing Then
-            Directory.CreateDirectory(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "conf", "para"))
+            Dim conf As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "conf")
+            Directory.CreateDirectory(Path.Combine(conf, "para"))
+            For Each n In {"myoi2.txt", "mysimbill.txt", "myrealbill.txt"}
+                File.Delete(Path.Combine(conf, n))
+            Next
             Dim forms = Type.GetType("teldezo.My.MyProject, teldezo").GetProperty("Forms", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)
             f = StartupTests.StartBehindCheck(CType(forms.GetType().GetProperty("Form1").GetValue(forms), Form1))
         End If
