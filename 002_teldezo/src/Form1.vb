@@ -343,6 +343,7 @@ Partial Public Class Form1
         If IO.File.Exists(mydocpath & "\conf\tgchatid.txt") Then
             TG_ChatId = Trim(IO.File.ReadAllText(mydocpath & "\conf\tgchatid.txt", System.Text.Encoding.UTF8))
         End If
+        建立TG2()
 
     End Sub
 

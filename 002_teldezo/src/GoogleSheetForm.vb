@@ -101,8 +101,8 @@ Public Class GoogleSheetForm
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
 
         Dim inputFile As String = "client_secret3.json"
-        Dim outputFile As String = "secret3.dat"
-        Dim password As String = "YOUR_PASSWORD_HERE"
+        Dim outputFile As String = mydocpath & "\secret3.dat"
+        Dim password As String = "YOUR_SECRET_PASSWORD"
 
         Dim jonnStr As String = IO.File.ReadAllText(inputFile, Encoding.UTF8)
 

@@ -15,7 +15,7 @@ Public Class OneClickErrorForm
 
         Try
             Dim basePath As String = AppDomain.CurrentDomain.BaseDirectory
-            Dim folders As String() = {"conf", "log", "logs"}
+            Dim folders As String() = {"conf", "Log", "logs"}
             ' Only files written in the last 72 hours are packed. A run at 10:00 keeps files
             ' written since 10:00 three days earlier.
             Dim cutoffDate As Date = [DateTime].Now.AddDays(-3) ' 設定三天前為篩選時間
