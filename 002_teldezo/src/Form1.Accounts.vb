@@ -64,9 +64,11 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' The real account: its money figures are the broker's (1626, set by the reply handler), its
-    ''' positions those of 1618 with 1616's prices, followed by the fills since.
+    ''' positions those of 1618 with 1616's prices, followed by the fills since. The start capital is
+    ''' the first 權益總值 seen (kept in myrealbill).
     ''' </summary>
     Private Sub 實際帳務計算()
+        If 實際帳務.起始資金 = 0 Then 實際帳務.起始資金 = 實際帳務.權益總值
         實際帳務.獲利金額 = 實際帳務.權益總值 - 實際帳務.起始資金
         帳務表格更新(實際帳務)
     End Sub

@@ -23,6 +23,7 @@ Partial Public Class Form1
     Public Sub Order(real As Boolean, BS As String, qty As Integer, CP As String, strike As String, price As Double, RIF As String, symbol As String, source As String)
         writeLog("Order real=" & real & " BS=" & BS & " qty=" & qty & " CP=" & CP & " strike=" & strike & " price=" & price & " RIF=" & RIF & " symbol=" & symbol & " source=" & source, True)
         If BS = "B" Then 一分鐘買單數 += 1 Else 一分鐘賣單數 += 1
+        產出下單理由回報(source, BS, CP, symbol, "口數=" & qty & " 價格=" & price)
         If real Then
             Dim requestId As Long = tfcom.GetRequestId()
             RequestID_dic(requestId) = source
