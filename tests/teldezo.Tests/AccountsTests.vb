@@ -8,8 +8,18 @@ Imports teldezo
 ''' (stand-in) book with the broker's equity.
 ''' </summary>
 Public Class AccountsTests
+    Implements IDisposable
     Const Any As BindingFlags = BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance
     Shared ReadOnly Conf As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "conf")
+
+    ''' <summary>
+    ''' The positions a test saved stay out of the other tests' start-ups.
+    ''' </summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        File.Delete(Path.Combine(Conf, "myoi2.txt"))
+        Module2.虛擬帳務 = New 帳務Class
+        Module2.實際帳務 = New 帳務Class
+    End Sub
 
     Shared Function Run(f As Form1, name As String, ParamArray args As Object()) As Object
         Return GetType(Form1).GetMethod(name, Any).Invoke(f, If(args.Length = 0, {Nothing, EventArgs.Empty}, args))
@@ -30,8 +40,8 @@ Public Class AccountsTests
     End Sub
 
     ''' <summary>
-    ''' Form1 behind the licence check with its window made (its grids post to it), empty books and a
-    ''' chain row per strike of the codes given (call code, put code).
+    ''' Form1 behind the licence check with empty books and a chain row per strike of the codes given
+    ''' (call code, put code).
     ''' </summary>
     Shared Function Start(sim As Boolean, fresh As Boolean, ParamArray chain As String()()) As Form1
         If fresh AndAlso Directory.Exists(Conf) Then Directory.Delete(Conf, True)
@@ -39,10 +49,7 @@ Public Class AccountsTests
         Module2.虛擬帳務 = New 帳務Class
         Module2.實際帳務 = New 帳務Class
         Symbol.Clear()
-        Dim f As New Form1()
-        GetType(Form).GetEvent("Load").RemoveEventHandler(f, [Delegate].CreateDelegate(GetType(EventHandler), f, GetType(Form1).GetMethod("Form1_Load", Any)))
-        f.Handle.ToString()
-        StartupTests.StartBehindCheck(f)
+        Dim f As Form1 = StartupTests.StartBehindCheck(New Form1())
         StartupTests.Member(Of CheckBox)(f, "SimOrderCheckBox").Checked = sim
         f.設定.達到暖機時間 = True
         Dim grid = StartupTests.Member(Of DataGridView)(f, "DataGridView1")

@@ -152,6 +152,8 @@ Public Class StartupTests
     Shared Function StartBehindCheck(f As Form1) As Form1
         Dim load As MethodInfo = GetType(Form1).GetMethod("Form1_Load", Any)
         GetType(Form).GetEvent("Load").RemoveEventHandler(f, [Delegate].CreateDelegate(GetType(EventHandler), f, load))
+        ' Load runs with the window made: LoadMyOI posts the position table to it (a saved conf\myoi2.txt).
+        f.Handle.ToString()
         GetType(Form1).GetMethod("InitTabStatusMap", Any).Invoke(f, Nothing)
         f.設定.RecordOriginalTabOrder(Member(Of TabControl)(f, "TabControl2"))
         f.LoadColumnWidths(Member(Of DataGridView)(f, "DataGridView1"))
