@@ -1,8 +1,6 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Private Const 帳務議題 As String = "002_teldezo: accounts, positions, margin check and combine/split"
-
     ''' <summary>
     ''' 執行組拆 sets these for 檢查是否組單: run the steps it finds, and split every combination first.
     ''' </summary>
