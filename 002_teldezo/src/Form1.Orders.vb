@@ -179,14 +179,15 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' The end of the recovery of an account's reports: from then on its reports are handled
-    ''' live, and the recovered ones of the chosen account fill the grid.
+    ''' live, and the recovered ones of the chosen account fill the grid, on the reports' own
+    ''' thread, so that no live report is kept and then put in a second time.
     ''' </summary>
     Private Sub tfcom_OnRecoverStatus(sender As Object, Topic As String, status As RECOVER_STATUS, RecoverCount As UInteger) Handles tfcom.OnRecoverStatus
         Dim account As String = Mid(Topic, InStrRev(Topic, "-") + 1)
         writeLog("凱基回補 " & Topic & " " & status.ToString() & " 筆數=" & RecoverCount, False)
         凱基委託回報回補結束_dic(account) = (status = RECOVER_STATUS.RECOVER_END)
         If 凱基委託回報回補結束_dic(account) AndAlso account = 凱基帳號 AndAlso Not 虛擬checkbox Then
-            Me.BeginInvoke(New Action(Sub() 更新凱基委成回回補資料(account)))
+            更新凱基委成回回補資料(account)
         End If
     End Sub
 
