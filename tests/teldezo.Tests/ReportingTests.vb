@@ -194,7 +194,8 @@ Public Class ReportingTests
         Run(f, "SaveGoogleSheetTimer_Tick", Nothing, EventArgs.Empty)
         Dim t As TimeSpan = Now.TimeOfDay
         If t >= New TimeSpan(8, 45, 0) AndAlso t <= New TimeSpan(13, 45, 0) OrElse t >= New TimeSpan(15, 0, 0) OrElse t <= New TimeSpan(5, 0, 0) Then
-            Assert.True(WaitFor(Function() rows()(0)(6) = "1,234,567"))
+            ' The sheet file is read while the upload may be rewriting it.
+            Assert.True(WaitFor(Function() rows().Select(Function(r) r.ElementAtOrDefault(6)).FirstOrDefault() = "1,234,567"))
         Else
             Threading.Thread.Sleep(1000)
             Assert.Equal("", rows()(0)(6))
