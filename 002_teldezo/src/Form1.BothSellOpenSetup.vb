@@ -142,7 +142,10 @@ Partial Public Class Form1
         雙賣建倉預約時間1DateTimePicker.Value = Today.Add(New TimeSpan(9, 45, 0))
         雙賣建倉預約時間2DateTimePicker.Value = Today.Add(New TimeSpan(22, 45, 0))
         雙賣建倉預約時間3DateTimePicker.Value = Today.Add(New TimeSpan(23, 45, 0))
+        雙賣建倉初始委派()
+    End Sub
 
+    Public Sub 雙賣建倉初始委派()
         加入變更事件(AddressOf 雙賣建倉ApplyColorChange, 雙賣建倉控制項())
     End Sub
 
