@@ -13,19 +13,6 @@ Public Class QuoteTests
         Return StartupTests.Member(Of T)(f, name)
     End Function
 
-    Shared Sub SetField(f As Object, name As String, value As Object)
-        f.GetType().GetField(name, Any).SetValue(f, value)
-    End Sub
-
-    Shared Function WaitFor(cond As Func(Of Boolean), seconds As Integer) As Boolean
-        Dim until As Date = Now.AddSeconds(seconds)
-        Do Until cond() OrElse Now > until
-            Application.DoEvents()
-            Threading.Thread.Sleep(20)
-        Loop
-        Return cond()
-    End Function
-
     ''' <summary>
     ''' Ends a form's sessions and timers without closing it (closing ends the process).
     ''' </summary>
@@ -65,7 +52,7 @@ Public Class QuoteTests
         Assert.True(Member(Of Boolean)(f, "凱基報價連線成功"))
 
         q.RetriveLastPrice("TW." & code)
-        Assert.True(WaitFor(Function() Module1.Symbol(code).賣價 > 0, 10))
+        Assert.True(ReportingTests.WaitFor(Function() Module1.Symbol(code).賣價 > 0, 10))
         Dim s = Module1.Symbol(code)
         Assert.True(s.買價 < s.賣價 AndAlso s.中價 = (s.買價 + s.賣價) / 2 AndAlso s.Delta > 0 AndAlso s.Delta < 1)
         Assert.Matches("^\d\d:\d\d:\d\d$", Member(Of String)(f, "ServerTime"))
@@ -85,13 +72,13 @@ Public Class QuoteTests
             root = Path.GetDirectoryName(root.TrimEnd(Path.DirectorySeparatorChar))
         Loop
         File.WriteAllText(Path.Combine(Conf, "oiurl.txt"), Path.Combine(root, "stubs", "OpenInterest", "oi.html"))
-        SetField(f, "授權_期貨帳號", "F004001-0001234")
+        ReportingTests.SetField(f, "授權_期貨帳號", "F004001-0001234")
         Member(Of Intelligence.QuoteCom)(f, "quote1").Connect("iquote.kgi.com.tw", 8000)
         f.繼續登入()
 
         Dim grid = Member(Of DataGridView)(f, "DataGridView1")
         Dim fid = Member(Of ComboBox)(f, "FIDComboBox")
-        Assert.True(WaitFor(Function() grid.RowCount > 0 AndAlso fid.Items.Count > 0 AndAlso Member(Of Integer)(f, "自算指數") > 10000, 30))
+        Assert.True(ReportingTests.WaitFor(Function() grid.RowCount > 0 AndAlso fid.Items.Count > 0 AndAlso Member(Of Integer)(f, "自算指數") > 10000, 30))
         Assert.Equal({"F004001-0001234"}, fid.Items.Cast(Of String)().ToArray())
         Dim contract As String = Member(Of ComboBox)(f, "ContractComboBox").Text
         Assert.Equal("TXO-", contract.Substring(0, 4))
@@ -104,7 +91,7 @@ Public Class QuoteTests
 
         Dim atm As Integer = Member(Of Integer)(f, "價平履約價index")
         Dim first As Object = grid.Rows(atm).Cells("成交_C").Value
-        Assert.True(WaitFor(Function() Not grid.Rows(atm).Cells("成交_C").Value.Equals(first), 30), "moving")
+        Assert.True(ReportingTests.WaitFor(Function() Not grid.Rows(atm).Cells("成交_C").Value.Equals(first), 30), "moving")
         Assert.True(CDbl(grid.Rows(atm).Cells("買進_P").Value) > 0 AndAlso CInt(grid.Rows(atm).Cells("OI_C").Value) > 0, "put bid, OI")
         Assert.Contains("期貨指數", Member(Of Label)(f, "TXLabel").Text)
         Assert.Contains(":", Member(Of Label)(f, "ServerTimeLabel").Text.Substring(13))

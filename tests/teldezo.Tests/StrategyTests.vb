@@ -310,7 +310,7 @@ Public Class StrategyTests
 
         Dim orders = StartupTests.Member(Of Dictionary(Of String, Form1.OrderNoDicClass))(f, "OrderNo_Dic")
         Dim no As String = orders.Keys.Single()
-        QuoteTests.WaitFor(Function() StartupTests.Member(Of DataGridView)(f, "OrderStatusDataGridView").Rows.Cast(Of DataGridViewRow)().Any(Function(r) "" & r.Cells("委託書號O").Value = no), 10)
+        ReportingTests.WaitFor(Function() StartupTests.Member(Of DataGridView)(f, "OrderStatusDataGridView").Rows.Cast(Of DataGridViewRow)().Any(Function(r) "" & r.Cells("委託書號O").Value = no), 10)
         state.委託時間 = Now.AddSeconds(-10)
         Run("雙賣建倉Timer_Tick", Nothing, EventArgs.Empty)
         Dim t As TimeSpan = Now.TimeOfDay
