@@ -84,6 +84,7 @@ Partial Public Class Form1
         If 減量 AndAlso value >= o.qty Then Exit Sub
         If o.real AndAlso 送改單(If(減量, ORDER_TYPE.MODIFY_QTY, ORDER_TYPE.MODIFY_PRICE), orderNo, o, If(減量, o.qty - value, 0), value) <> 0 Then Exit Sub
         If 減量 Then
+            If Not o.real Then o.cancelQty += o.qty - value
             o.qty = value
             If Not o.real Then 更新委託列(orderNo, If(value = 0, "C", "D"), "", value)
             If value = 0 AndAlso Not o.real Then OrderNo_Dic.Remove(orderNo)

@@ -197,6 +197,13 @@ Public Class OrderTests
         ' A second cancel finds no order: the row says so.
         f.Delete(no, "手動下單")
         Assert.Equal("程式刪單時，找不到這筆委託單號詳細資料", Cell(Row(f, no), "委託回報O"))
+        ' A cut order that then fills keeps its cut lots in 取消量 (matched in the sessions only).
+        Dim cut As String = SimOrder(f, "S", 3, 120, "R", "手動下單")
+        f.改單(cut, True, 1)
+        Symbol(Code).買價 = 120
+        Run(f, "SimTimer_Tick", Nothing, EventArgs.Empty)
+        If InSession Then Pump(Function() Cell(Row(f, cut), "成交量O") = "1", "fill of the cut order")
+        Assert.Equal("2", Cell(Row(f, cut), "取消量O"))
         f.Hide()
     End Sub
 
