@@ -13,7 +13,7 @@ Partial Public Class Form1
         Dim tokenFile As String = mydocpath & "\conf\tgtoken.txt"
         Dim apiFile As String = mydocpath & "\conf\tgapi.txt"
         If Not File.Exists(tokenFile) Then Exit Sub
-        Dim api As String = If(File.Exists(apiFile), Trim(File.ReadAllText(apiFile, System.Text.Encoding.UTF8)), "http://127.0.0.1:8081")
+        Dim api As String = If(File.Exists(apiFile), File.ReadAllText(apiFile, System.Text.Encoding.UTF8).Trim(), "http://127.0.0.1:8081")
         Try
             TG2 = New TelegramBotClient(New TelegramBotClientOptions(Trim(File.ReadAllText(tokenFile, System.Text.Encoding.UTF8)), api))
         Catch ex As Exception
@@ -81,7 +81,7 @@ Partial Public Class Form1
     ''' Sends a picture of the window to Telegram now.
     ''' </summary>
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
-        TakePhotoOld("手動_" & Now.ToString("HHmmss") & ".jpg")
+        TakePhotoOld2("手動_" & Now.ToString("HHmmss") & ".jpg")
     End Sub
 #End Region
 

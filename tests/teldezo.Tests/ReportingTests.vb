@@ -103,7 +103,7 @@ Public Class ReportingTests
         server.Start()
         Try
             Dim f As Form1 = Fresh()
-            File.WriteAllText(Path.Combine(Conf, "tgapi.txt"), "http://127.0.0.1:" & port)
+            File.WriteAllText(Path.Combine(Conf, "tgapi.txt"), "http://127.0.0.1:" & port & vbLf)
             Dim chat As String = Path.Combine(received, "777")
             Dim texts As Func(Of String()) = Function() If(Directory.Exists(chat), Directory.GetFiles(chat, "*.txt").OrderBy(Function(p) CInt(Path.GetFileNameWithoutExtension(p))).Select(Function(p) File.ReadAllText(p)).ToArray(), {})
 
@@ -152,8 +152,11 @@ Public Class ReportingTests
             Using photo As Image = Image.FromFile(Directory.GetFiles(chat, "*.jpg")(0))
                 Assert.Equal(f.Bounds.Size, photo.Size)
             End Using
+            ' Button3 (hidden) sends a picture of the window by hand.
+            Run(f, "Button3_Click", Nothing, EventArgs.Empty)
+            Assert.True(WaitFor(Function() Directory.GetFiles(chat, "*.jpg").Length = 2))
             Threading.Thread.Sleep(500)
-            Assert.Equal(6, Directory.GetFiles(chat).Length)
+            Assert.Equal(7, Directory.GetFiles(chat).Length)
         Finally
             server.Stop()
         End Try
