@@ -299,7 +299,7 @@ namespace Smart
                 return Desk.Change(old, "M", () =>
                 {
                     if (qty < 0) return -5;
-                    if (price > 0) old.Price = price;
+                    if (price != 0) old.Price = price;
                     if (stopPrice > 0) old.StopPrice = stopPrice;
                     if (qty > 0) old.Leaves = qty;
                     old.OrgCnt = old.CNT;

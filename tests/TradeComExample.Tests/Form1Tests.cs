@@ -277,6 +277,20 @@ namespace TradeComExample.Tests
             string[] two = Until(() => Rows("dgv3314").LastOrDefault(r => r[0] == "I"), "3314");
             Assert.Equal(new[] { "TW", "201309", "S" }, new[] { two[20], two[21], two[24] });
             Row("dgv3315", 0, "I", 4, two[4]);
+
+            // A two-leg limit order at a negative price rests; MODIFY gives it another negative price.
+            Ctl<ComboBox>("cbPF").Text = "2.限價";
+            Set("tbFPrice", "-50");
+            Click("btnForder");
+            string[] spread = Until(() => Rows("dgv3314").LastOrDefault(r => r[0] == "I" && r[4] != two[4]), "resting 3314");
+            Set("tbWEBID", spread[11]);
+            Set("tbOrgSEQ", spread[14]);
+            Set("tbOrgOrdNo", spread[4]);
+            Ctl<ComboBox>("cbFFunc").Text = "M.改單";
+            Set("tbFPrice", "-40");
+            Set("tbQty", "1");
+            Assert.Null(Box(() => Click("btnForder")));
+            Assert.Equal(new[] { "-40", "0", "4", "1" }, Row("dgv3314", 0, "M", 4, spread[4]).Skip(29).Take(4));
         }
 
         [Fact]
