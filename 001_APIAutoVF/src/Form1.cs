@@ -367,7 +367,7 @@ namespace API_AutoVF {
 
     private void CalcMaskStart(string id) {
       int idx = id.IndexOf('@');
-      if (idx > 0) MaskStartIndex = idx + 1 + CalcMaskStart(id[idx + 1], id[idx + 2]);
+      if (idx > 0 && id.Length > idx + 2) MaskStartIndex = idx + 1 + CalcMaskStart(id[idx + 1], id[idx + 2]);
       else MaskStartIndex = CalcMaskStart(id[0], id[1]);
     }
 
