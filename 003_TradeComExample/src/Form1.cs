@@ -557,10 +557,11 @@ namespace TradeComExample
             tfcom.ShowLogin();
 
             // The click handler does not return until the connection reports CLOSED, polling every
-            // 100 ms. The UI thread stays blocked for that whole time, so no other control on this
-            // form responds until the status reads CLOSED.
+            // 100 ms. Pending window messages are processed on each pass, so the form and the
+            // status events sent through Invoke keep running until the status reads CLOSED.
             while ( tfcom.ConnectionStatus() != CONNECTION_STATUS.CLOSED )
             {
+                Application.DoEvents();
                 System.Threading.Thread.Sleep(100);
             }
         }
