@@ -108,6 +108,9 @@ namespace APIAutoVF.Tests {
       Assert.Equal("A123456789", tb.Text);
       eye.Checked = false;
       Assert.Equal("A12345****", tb.Text);
+      TypeID("@B123456789");
+      Assert.Equal("A123456789@B12345****", tb.Text);
+      Assert.Equal("A123456789@B123456789", Call("GetUnMaskID", tb.Text));
     }
 
     [Fact]
