@@ -184,7 +184,7 @@ Partial Public Class Form1
         Public 總價格 As Double
         Public 淨口數 As Integer
         Public 淨總價格 As Double
-        Public OI_BUY, OI_SEC As Integer ' lots and average price per side, as the position table (Form1.44.vb) sums them
+        Public OI_BUY, OI_SEC As Integer ' lots and average price per side, as the position table (Form1.ReportsAndPositions.vb) sums them
         Public ave_price_BUY, ave_price_SEC As Double
     End Class
 
