@@ -41,7 +41,7 @@ namespace API_AutoVF {
 
     public Form1() {
       InitializeComponent();
-      tfcom = new TaiFexCom("10.4.99.71", 8000, "TST", Language.Chinese, true);
+      tfcom = new TaiFexCom("10.4.99.71", serverPort, "TST", Language.Chinese, true);
       this.Text = string.Format("API自動驗證工具(期)-{0}[TradeCom Version:{1}]", bProduction?"正式":"測試", tfcom.version);
       tfcom.OnRcvMessage += OnRcvMessage;
       tfcom.OnGetStatus +=OnGetStatus;
@@ -52,12 +52,11 @@ namespace API_AutoVF {
       for (int i = 0; i < MaskLength; i++) MaskedValue[i] = ' ';
     }
 
-    private void OnGetStatus(object sender, COM_STATUS staus, byte[] msg) {
-      TaiFexCom tc = (TaiFexCom)sender;
+    private void OnGetStatus(object sender, COM_STATUS status, byte[] msg) {
       if (this.InvokeRequired) {
         OnGetStatus_EventHandler d = new OnGetStatus_EventHandler(OnGetStatus);
-        this.Invoke(d, new object[] { sender, staus, msg });
-      } else OnGetStatusUpdateUI(sender, staus, msg);
+        this.Invoke(d, new object[] { sender, status, msg });
+      } else OnGetStatusUpdateUI(sender, status, msg);
     }
 
     private void OnRcvMessage(object sender, PackageBase package) {
@@ -71,7 +70,6 @@ namespace API_AutoVF {
           case DT.LOGIN:          //Login Response
             P001503 login = (P001503)package;
             AcctName = login.Name;
-            P001503_2[] list = login.p001503_2;
             if (login.Code != 0) AddInfo("登入失敗 CODE = " + login.Code + " " + tfcom.GetMessageMap(login.Code));
             else {
               SendTestOrder();
@@ -99,11 +97,11 @@ namespace API_AutoVF {
         // but still logs out and clears the inputs.
         if (pkg.ErrCode == "0000") AddInfo(s + "API驗證成功"); 
         else if (pkg.ErrCode == "9999") AddInfo(s + "API驗證失敗");
-        LogOutnClearInputValue();
+        LogOutAndClearInputValue();
       }
     }
 
-    private void LogOutnClearInputValue() {
+    private void LogOutAndClearInputValue() {
       AddInfo("登出並清空資料,若須驗證其他帳號,請重新輸入/申請驗證!");
       tfcom.Logout();
       tbID.Text = "";
@@ -118,10 +116,9 @@ namespace API_AutoVF {
       tfcom.ReceiveRequest(pkgbase, request);
     }
 
-    private void OnGetStatusUpdateUI(object sender, COM_STATUS staus, byte[] msg) {
-      TaiFexCom tc = (TaiFexCom)sender;
+    private void OnGetStatusUpdateUI(object sender, COM_STATUS status, byte[] msg) {
       string s = null;
-      switch (staus) {
+      switch (status) {
         case COM_STATUS.LOGIN_READY:            //Login前,如收到此資訊則表示連線OK可開始Login
           break;
         case COM_STATUS.LOGIN_FAIL:             //Login失敗
@@ -150,7 +147,7 @@ namespace API_AutoVF {
         case COM_STATUS.ACK_REQUESTID:            //取得最新的序列號
           break;
         default:
-          s = staus + ":" + encoding.GetString(msg);
+          s = status + ":" + encoding.GetString(msg);
           AddInfo(s);
           break;
       }
@@ -207,7 +204,7 @@ namespace API_AutoVF {
         AccountItem item = tfcom.GetBrokerIdAccount(BrokerID, Account);
         if (item == null) {
           AddInfo(string.Format("{0}-{1}非{2}帳號,無法認證!", BrokerID, Account, ID));
-          LogOutnClearInputValue();
+          LogOutAndClearInputValue();
           return;
         }
         // The symbol is built from the current year and month, e.g. "MXF" with "202407".
@@ -228,7 +225,7 @@ namespace API_AutoVF {
         SendPackage(p06, nReqId);
         AddInfo(string.Format("送出委託{0}-{1} {2},SERVER 認證中", BrokerID, Account, Symbol));
       } catch (Exception ex) {
-        AddInfo(ex.Message.ToString());
+        AddInfo(ex.Message);
       }
     }
 
@@ -380,19 +377,19 @@ namespace API_AutoVF {
       CalcMaskStart(id);
       // Each blank slot in MaskedValue is a masked char the user deleted, so the shown text is one
       // char shorter for each and the loop has to run longer by the same count.
-      int max = id.Length; int nraId = 0;
+      int max = id.Length; int skipped = 0;
       for (int i = 0; i < MaskLength; i++) {
         if (MaskedValue[i] == ' ') max++;
       }
-      string nraid = "";
+      string newId = "";
       for (int i = 0; i < max; i++) {
         if (i > MaskStartIndex - 1 && i < MaskStartIndex + MaskLength) {
           if (MaskedValue[i - MaskStartIndex] != ' ') {
-            nraid += MaskedValue[i - MaskStartIndex];
-          } else nraId++;
-        } else nraid += id[i - nraId];
+            newId += MaskedValue[i - MaskStartIndex];
+          } else skipped++;
+        } else newId += id[i - skipped];
       }
-      return nraid;
+      return newId;
     }
 
     /// <summary>
@@ -403,15 +400,15 @@ namespace API_AutoVF {
     private string SetMaskedID(string id) {
       try {
         if (id.IndexOf(MaskChar) > 0) return id;
-        string nraid = "";
+        string newId = "";
         CalcMaskStart(id);
         for (int i = 0; i < id.Length; i++) {
           if (i > MaskStartIndex - 1 && i < MaskStartIndex + MaskLength) {
             MaskedValue[i - MaskStartIndex] = id[i];
-            nraid += MaskChar;
-          } else nraid += id[i];
+            newId += MaskChar;
+          } else newId += id[i];
         }
-        return nraid;
+        return newId;
       } catch {
         return id;
       }

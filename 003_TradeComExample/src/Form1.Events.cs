@@ -475,13 +475,13 @@ namespace TradeComExample
         /// This handler does not marshal to the UI thread itself. Everything it shows goes through
         /// AddInfo or the queue-warning label.
         /// </summary>
-        private void OnGetStatusUpdateUI(object sender, COM_STATUS staus, byte[] msg)
+        private void OnGetStatusUpdateUI(object sender, COM_STATUS status, byte[] msg)
         {
             // As in OnRecoverStatus, the sender must be a TaiFexCom, while server host, port and
             // IP are read from the tfcom field instead.
             TaiFexCom com = (TaiFexCom)sender;
             string s = null;
-            switch (staus)
+            switch (status)
             {
                 case COM_STATUS.COM_ONLINE:
                     AddInfo("登入成功:" + string.Join(",", com.Accounts));

@@ -590,7 +590,7 @@ namespace TradeComExample
         /// Handler for status changes from tfcom. The raw byte payload is handed to
         /// OnGetStatusUpdateUI unchanged, along with the status value.
         /// </summary>
-        void OnGetStatus(object sender, COM_STATUS staus, byte [] msg)
+        void OnGetStatus(object sender, COM_STATUS status, byte [] msg)
         {
             // Status events can arrive on a thread other than the one that created the form.
             // Controls may only be touched from their own thread, so the call is re-sent through
@@ -600,11 +600,11 @@ namespace TradeComExample
                 OnGetStatus_EventHandler old = new OnGetStatus_EventHandler(OnGetStatus);
                 // Invoke is synchronous. The raising thread waits here until the UI thread has run
                 // OnGetStatus again, where InvokeRequired is false and the update runs.
-                this.Invoke(old, new object[] { sender, staus, msg });
+                this.Invoke(old, new object[] { sender, status, msg });
                 // Without this return the update would run a second time on the wrong thread.
                 return;
             }
-            OnGetStatusUpdateUI(sender, staus, msg);
+            OnGetStatusUpdateUI(sender, status, msg);
         }
 
     }
