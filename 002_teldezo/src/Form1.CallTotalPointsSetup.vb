@@ -421,11 +421,12 @@ Partial Public Class Form1
 #Region "Call總點數ApplyButton_Click"
     ''' <summary>
     ''' Saves first and checks the ordering after. A bad ordering warns but does not undo the save.
-    ''' The range check inside the save can still block it, but the success message shows anyway.
+    ''' When the range check inside the save blocks it, no success message or ordering check follows.
     ''' </summary>
     Private Sub Call總點數ApplyButton_Click(sender As Object, e As EventArgs) Handles Call總點數ApplyButton.Click
 
         Call總點數參數Save("", False)
+        If Call總點數智能aNumericUpDown.Value > Call總點數智能bNumericUpDown.Value Then Exit Sub
 
         MsgBox("Call總點數管控_參數已儲存")
 
