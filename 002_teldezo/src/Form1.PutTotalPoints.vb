@@ -54,7 +54,7 @@ Partial Public Class Form1 'jo
                     writeLog("主側設定(操作、口數、檔位、價位):" & Put總點數大於1操作 & "," & Put總點數大於1口數 & "," & Put總點數大於1檔位 & "," & Put總點數大於1價位, True)
                     writeLog("右側設定(操作、口數、檔位、價位):" & Put總點數大於1操作2 & "," & Put總點數大於1口數2 & "," & Put總點數大於1檔位2 & "," & Put總點數大於1價位2, True)
                     writeLog("複合單=" & Put總點數大於1複合單 & " 優先平價內=" & Put總點數大於1優先平價內 & "  新賣點數不得小於=" & Put總點數新賣點數小, True)
-                    If Call總點數智能移檔 Then writeLog("Call總點數智能移檔(" & Put總點數智能a & "、" & Put總點數智能b & "、" & Put總點數智能c & "、" & Put總點數智能d & "、" & Put總點數智能e & ")", True)
+                    If Put總點數智能移檔 Then writeLog("Call總點數智能移檔(" & Put總點數智能a & "、" & Put總點數智能b & "、" & Put總點數智能c & "、" & Put總點數智能d & "、" & Put總點數智能e & ")", True)
 
                     Dim dr = BSOP(Put總點數大於1操作, Put總點數大於1口數, Put總點數大於1檔位, Put總點數大於1價位, Put總點數大於1操作2, Put總點數大於1口數2, Put總點數大於1檔位2, Put總點數大於1價位2, Put總點數大於1優先平價內, Put總點數智能移檔, Put總點數智能a, Put總點數智能b, Put總點數智能c, Put總點數智能d, Put總點數智能e, Put總點數新賣點數小, Put總點數大於1複合單)
                     ' BSOP returns one comma-separated string. Fields 0 to 6 are the main leg's
@@ -94,7 +94,7 @@ Partial Public Class Form1 'jo
                     writeLog("主側設定(操作、口數、檔位、價位):" & Put總點數大於2操作 & "," & Put總點數大於2口數 & "," & Put總點數大於2檔位 & "," & Put總點數大於2價位, True)
                     writeLog("右側設定(操作、口數、檔位、價位):" & Put總點數大於2操作2 & "," & Put總點數大於2口數2 & "," & Put總點數大於2檔位2 & "," & Put總點數大於2價位2, True)
                     writeLog("複合單=" & Put總點數大於2複合單 & " 優先平價內=" & Put總點數大於2優先平價內 & "  新賣點數不得小於=" & Put總點數新賣點數小, True)
-                    If Call總點數智能移檔 Then writeLog("Call總點數智能移檔(" & Put總點數智能a & "、" & Put總點數智能b & "、" & Put總點數智能c & "、" & Put總點數智能d & "、" & Put總點數智能e & ")", True)
+                    If Put總點數智能移檔 Then writeLog("Call總點數智能移檔(" & Put總點數智能a & "、" & Put總點數智能b & "、" & Put總點數智能c & "、" & Put總點數智能d & "、" & Put總點數智能e & ")", True)
 
                     Dim dr2 = BSOP(Put總點數大於2操作, Put總點數大於2口數, Put總點數大於2檔位, Put總點數大於2價位, Put總點數大於2操作2, Put總點數大於2口數2, Put總點數大於2檔位2, Put總點數大於2價位2, Put總點數大於2優先平價內, Put總點數智能移檔, Put總點數智能a, Put總點數智能b, Put總點數智能c, Put總點數智能d, Put總點數智能e, Put總點數新賣點數小, Put總點數大於2複合單)
                     Dim t3 As String() = Split(dr2, ",")
@@ -121,7 +121,7 @@ Partial Public Class Form1 'jo
                     writeLog("主側設定(操作、口數、檔位、價位):" & Put總點數小於1操作 & "," & Put總點數小於1口數 & "," & Put總點數小於1檔位 & "," & Put總點數小於1價位, True)
                     writeLog("右側設定(操作、口數、檔位、價位):" & Put總點數小於1操作2 & "," & Put總點數小於1口數2 & "," & Put總點數小於1檔位2 & "," & Put總點數小於1價位2, True)
                     writeLog("複合單=" & Put總點數小於1複合單 & " 優先平價內=" & Put總點數小於1優先平價內 & "  新賣點數不得小於=" & Put總點數新賣點數小, True)
-                    If Call總點數智能移檔 Then writeLog("Call總點數智能移檔(" & Put總點數智能a & "、" & Put總點數智能b & "、" & Put總點數智能c & "、" & Put總點數智能d & "、" & Put總點數智能e & ")", True)
+                    If Put總點數智能移檔 Then writeLog("Call總點數智能移檔(" & Put總點數智能a & "、" & Put總點數智能b & "、" & Put總點數智能c & "、" & Put總點數智能d & "、" & Put總點數智能e & ")", True)
 
                     Dim dr = BSOP(Put總點數小於1操作, Put總點數小於1口數, Put總點數小於1檔位, Put總點數小於1價位, Put總點數小於1操作2, Put總點數小於1口數2, Put總點數小於1檔位2, Put總點數小於1價位2, Put總點數小於1優先平價內, Put總點數智能移檔, Put總點數智能a, Put總點數智能b, Put總點數智能c, Put總點數智能d, Put總點數智能e, Put總點數新賣點數小, Put總點數小於1複合單)
                     Dim t3 As String() = Split(dr, ",")
@@ -148,7 +148,7 @@ Partial Public Class Form1 'jo
                     writeLog("主側設定(操作、口數、檔位、價位):" & Put總點數小於2操作 & "," & Put總點數小於2口數 & "," & Put總點數小於2檔位 & "," & Put總點數小於2價位, True)
                     writeLog("右側設定(操作、口數、檔位、價位):" & Put總點數小於2操作2 & "," & Put總點數小於2口數2 & "," & Put總點數小於2檔位2 & "," & Put總點數小於2價位2, True)
                     writeLog("複合單=" & Put總點數小於2複合單 & " 優先平價內=" & Put總點數小於2優先平價內 & "  新賣點數不得小於=" & Put總點數新賣點數小, True)
-                    If Call總點數智能移檔 Then writeLog("Call總點數智能移檔(" & Put總點數智能a & "、" & Put總點數智能b & "、" & Put總點數智能c & "、" & Put總點數智能d & "、" & Put總點數智能e & ")", True)
+                    If Put總點數智能移檔 Then writeLog("Call總點數智能移檔(" & Put總點數智能a & "、" & Put總點數智能b & "、" & Put總點數智能c & "、" & Put總點數智能d & "、" & Put總點數智能e & ")", True)
 
                     Dim dr = BSOP(Put總點數小於2操作, Put總點數小於2口數, Put總點數小於2檔位, Put總點數小於2價位, Put總點數小於2操作2, Put總點數小於2口數2, Put總點數小於2檔位2, Put總點數小於2價位2, Put總點數小於2優先平價內, Put總點數智能移檔, Put總點數智能a, Put總點數智能b, Put總點數智能c, Put總點數智能d, Put總點數智能e, Put總點數新賣點數小, Put總點數小於2複合單)
                     Dim t3 As String() = Split(dr, ",")
@@ -185,7 +185,7 @@ Partial Public Class Form1 'jo
                     writeLog("主側設定(操作、口數、檔位、價位):" & Put總點數大於2操作 & "," & Put總點數大於2口數 & "," & Put總點數大於2檔位 & "," & Put總點數大於2價位, True)
                     writeLog("右側設定(操作、口數、檔位、價位):" & Put總點數大於2操作2 & "," & Put總點數大於2口數2 & "," & Put總點數大於2檔位2 & "," & Put總點數大於2價位2, True)
                     writeLog("複合單=" & Put總點數大於2複合單 & " 優先平價內=" & Put總點數大於2優先平價內 & "  新賣點數不得小於=" & Put總點數新賣點數小, True)
-                    If Call總點數智能移檔 Then writeLog("Call總點數智能移檔(" & Put總點數智能a & "、" & Put總點數智能b & "、" & Put總點數智能c & "、" & Put總點數智能d & "、" & Put總點數智能e & ")", True)
+                    If Put總點數智能移檔 Then writeLog("Call總點數智能移檔(" & Put總點數智能a & "、" & Put總點數智能b & "、" & Put總點數智能c & "、" & Put總點數智能d & "、" & Put總點數智能e & ")", True)
 
                     Dim dr2 = BSOP(Put總點數大於2操作, Put總點數大於2口數, Put總點數大於2檔位, Put總點數大於2價位, Put總點數大於2操作2, Put總點數大於2口數2, Put總點數大於2檔位2, Put總點數大於2價位2, Put總點數大於2優先平價內, Put總點數智能移檔, Put總點數智能a, Put總點數智能b, Put總點數智能c, Put總點數智能d, Put總點數智能e, Put總點數新賣點數小, Put總點數大於2複合單)
                     Dim t3 As String() = Split(dr2, ",")
@@ -212,7 +212,7 @@ Partial Public Class Form1 'jo
                     writeLog("主側設定(操作、口數、檔位、價位):" & Put總點數大於1操作 & "," & Put總點數大於1口數 & "," & Put總點數大於1檔位 & "," & Put總點數大於1價位, True)
                     writeLog("右側設定(操作、口數、檔位、價位):" & Put總點數大於1操作2 & "," & Put總點數大於1口數2 & "," & Put總點數大於1檔位2 & "," & Put總點數大於1價位2, True)
                     writeLog("複合單=" & Put總點數大於1複合單 & " 優先平價內=" & Put總點數大於1優先平價內 & "  新賣點數不得小於=" & Put總點數新賣點數小, True)
-                    If Call總點數智能移檔 Then writeLog("Call總點數智能移檔(" & Put總點數智能a & "、" & Put總點數智能b & "、" & Put總點數智能c & "、" & Put總點數智能d & "、" & Put總點數智能e & ")", True)
+                    If Put總點數智能移檔 Then writeLog("Call總點數智能移檔(" & Put總點數智能a & "、" & Put總點數智能b & "、" & Put總點數智能c & "、" & Put總點數智能d & "、" & Put總點數智能e & ")", True)
 
                     Dim dr = BSOP(Put總點數大於1操作, Put總點數大於1口數, Put總點數大於1檔位, Put總點數大於1價位, Put總點數大於1操作2, Put總點數大於1口數2, Put總點數大於1檔位2, Put總點數大於1價位2, Put總點數大於1優先平價內, Put總點數智能移檔, Put總點數智能a, Put總點數智能b, Put總點數智能c, Put總點數智能d, Put總點數智能e, Put總點數新賣點數小, Put總點數大於1複合單)
                     Dim t3 As String() = Split(dr, ",")
@@ -243,7 +243,7 @@ Partial Public Class Form1 'jo
                     writeLog("主側設定(操作、口數、檔位、價位):" & Put總點數小於2操作 & "," & Put總點數小於2口數 & "," & Put總點數小於2檔位 & "," & Put總點數小於2價位, True)
                     writeLog("右側設定(操作、口數、檔位、價位):" & Put總點數小於2操作2 & "," & Put總點數小於2口數2 & "," & Put總點數小於2檔位2 & "," & Put總點數小於2價位2, True)
                     writeLog("複合單=" & Put總點數小於2複合單 & " 優先平價內=" & Put總點數小於2優先平價內 & "  新賣點數不得小於=" & Put總點數新賣點數小, True)
-                    If Call總點數智能移檔 Then writeLog("Call總點數智能移檔(" & Put總點數智能a & "、" & Put總點數智能b & "、" & Put總點數智能c & "、" & Put總點數智能d & "、" & Put總點數智能e & ")", True)
+                    If Put總點數智能移檔 Then writeLog("Call總點數智能移檔(" & Put總點數智能a & "、" & Put總點數智能b & "、" & Put總點數智能c & "、" & Put總點數智能d & "、" & Put總點數智能e & ")", True)
 
                     Dim dr = BSOP(Put總點數小於2操作, Put總點數小於2口數, Put總點數小於2檔位, Put總點數小於2價位, Put總點數小於2操作2, Put總點數小於2口數2, Put總點數小於2檔位2, Put總點數小於2價位2, Put總點數小於2優先平價內, Put總點數智能移檔, Put總點數智能a, Put總點數智能b, Put總點數智能c, Put總點數智能d, Put總點數智能e, Put總點數新賣點數小, Put總點數小於2複合單)
                     Dim t3 As String() = Split(dr, ",")
@@ -272,7 +272,7 @@ Partial Public Class Form1 'jo
                     writeLog("主側設定(操作、口數、檔位、價位):" & Put總點數小於1操作 & "," & Put總點數小於1口數 & "," & Put總點數小於1檔位 & "," & Put總點數小於1價位, True)
                     writeLog("右側設定(操作、口數、檔位、價位):" & Put總點數小於1操作2 & "," & Put總點數小於1口數2 & "," & Put總點數小於1檔位2 & "," & Put總點數小於1價位2, True)
                     writeLog("複合單=" & Put總點數小於1複合單 & " 優先平價內=" & Put總點數小於1優先平價內 & "  新賣點數不得小於=" & Put總點數新賣點數小, True)
-                    If Call總點數智能移檔 Then writeLog("Call總點數智能移檔(" & Put總點數智能a & "、" & Put總點數智能b & "、" & Put總點數智能c & "、" & Put總點數智能d & "、" & Put總點數智能e & ")", True)
+                    If Put總點數智能移檔 Then writeLog("Call總點數智能移檔(" & Put總點數智能a & "、" & Put總點數智能b & "、" & Put總點數智能c & "、" & Put總點數智能d & "、" & Put總點數智能e & ")", True)
 
                     Dim dr = BSOP(Put總點數小於1操作, Put總點數小於1口數, Put總點數小於1檔位, Put總點數小於1價位, Put總點數小於1操作2, Put總點數小於1口數2, Put總點數小於1檔位2, Put總點數小於1價位2, Put總點數小於1優先平價內, Put總點數智能移檔, Put總點數智能a, Put總點數智能b, Put總點數智能c, Put總點數智能d, Put總點數智能e, Put總點數新賣點數小, Put總點數小於1複合單)
                     Dim t3 As String() = Split(dr, ",")
