@@ -320,6 +320,7 @@ Partial Public Class Form1
     End Sub
     Private Sub Put總點數ApplyButton_Click(sender As Object, e As EventArgs) Handles Put總點數ApplyButton.Click
         Put總點數參數Save("", False)
+        If Put總點數智能aNumericUpDown.Value > Put總點數智能bNumericUpDown.Value Then Exit Sub
         MsgBox("Put總點數管控_參數已儲存")
         ' Thresholds must strictly decrease in the order 大於2, 大於1, 小於1, 小於2. For example, 300,
         ' 200, 100, 50 passes, while 200, 200, 100, 50 warns because equal values fail. The
