@@ -174,7 +174,9 @@ Partial Public Class Form1
 
                     If CP_Check(token) = "C" Then
                         'Call 型態
-                        DataGridView1.Rows(DataGridView1.RowCount - 1).Cells("代碼_C").Value = token
+                        For i As Integer = 0 To DataGridView1.RowCount - 1
+                            If Mid(token, 4, 5) = CStr(DataGridView1.Rows(i).Cells("履約價").Value) Then DataGridView1.Rows(i).Cells("代碼_C").Value = token
+                        Next
                         HandCallSymbolComboBox.Items.Add(token)
                         If Symbol.ContainsKey(token) = False Then
                             Dim test As New myFuturesItems
