@@ -447,8 +447,8 @@ Partial Public Class Form1
                         Dim PUT口數, CALL口數 As Double
                         ' The points are split in the ratio of the configured lot counts, divided
                         ' by the mid price and rounded to whole lots, as in the lower branch.
-                        PUT口數 = Math.Round((PUT需增加點數 * OrderStr_不介於口數b / (OrderStr_不介於口數a + OrderStr_不介於口數b)) / Symbol(OrderStr(6)).中價, 0)
-                        CALL口數 = Math.Round((CALL需減少點數 * OrderStr_不介於口數a / (OrderStr_不介於口數a + OrderStr_不介於口數b)) / Symbol(OrderStr2(6)).中價, 0)
+                        PUT口數 = Math.Round((PUT需增加點數 * OrderStr_不介於口數a / (OrderStr_不介於口數a + OrderStr_不介於口數b)) / Symbol(OrderStr(6)).中價, 0)
+                        CALL口數 = Math.Round((CALL需減少點數 * OrderStr_不介於口數b / (OrderStr_不介於口數a + OrderStr_不介於口數b)) / Symbol(OrderStr2(6)).中價, 0)
                         If 優先平價內 = False Then
                             OrderStr(1) = (PUT口數).ToString  '把口數換掉，半平倉再下單就不用重改資料
                             OrderStr2(1) = (CALL口數).ToString
