@@ -228,11 +228,20 @@ Partial Public Class Form1
         取參數Form.ShowDialog()
     End Sub
 
+    Private Function CP比值平衡法範圍正確() As Boolean
+        Return CP比值平衡法不介於1下限NumericUpDown.Value <= CP比值平衡法不介於1上限NumericUpDown.Value AndAlso
+            CP比值平衡法不介於2下限NumericUpDown.Value <= CP比值平衡法不介於2上限NumericUpDown.Value AndAlso
+            CP比值平衡法不介於3下限NumericUpDown.Value <= CP比值平衡法不介於3上限NumericUpDown.Value AndAlso
+            CP比值平衡法智能下限NumericUpDown.Value <= CP比值平衡法智能上限NumericUpDown.Value AndAlso
+            CP比值平衡法AI智能下限NumericUpDown.Value <= CP比值平衡法AI智能上限NumericUpDown.Value
+    End Function
+
     ''' <summary>
     ''' The warnings below are advisory only. The values are already saved and are not changed.
     ''' </summary>
     Private Sub CP比值平衡法ApplyButton_Click(sender As Object, e As EventArgs) Handles CP比值平衡法ApplyButton.Click
         CP比值平衡法參數Save("", False)
+        If Not CP比值平衡法範圍正確() Then Exit Sub
         MsgBox("CP比值平衡法_參數已儲存")
 
         If CP比值平衡法保證金不足錢RadioButton.Checked Then
