@@ -70,14 +70,14 @@ Partial Public Class Form1
         ' 右第一 0.05, band 1 is 0.35 to 0.45.
         Label310.Text = 點數試算.基礎策略中心點
 
-        點數試算左第一 = 點數試算左第一NumericUpDown.Value
-        點數試算左第二 = 點數試算左第二NumericUpDown.Value
-        點數試算左第四 = 點數試算左第四NumericUpDown.Value
+        Dim 點數試算左第一 As Decimal = 點數試算左第一NumericUpDown.Value
+        Dim 點數試算左第二 As Decimal = 點數試算左第二NumericUpDown.Value
+        Dim 點數試算左第四 As Decimal = 點數試算左第四NumericUpDown.Value
 
-        點數試算右第一 = 點數試算右第一NumericUpDown.Value
-        點數試算右第二 = 點數試算右第二NumericUpDown.Value
-        點數試算右第三 = 點數試算右第三NumericUpDown.Value
-        點數試算右AI = 點數試算右AINumericUpDown.Value
+        Dim 點數試算右第一 As Decimal = 點數試算右第一NumericUpDown.Value
+        Dim 點數試算右第二 As Decimal = 點數試算右第二NumericUpDown.Value
+        Dim 點數試算右第三 As Decimal = 點數試算右第三NumericUpDown.Value
+        Dim 點數試算右AI As Decimal = 點數試算右AINumericUpDown.Value
 
         點數試算.CALL2 = Math.Round(點數試算.CALL3 * 點數試算左第二, 2)
         點數試算.PUT2 = Math.Round(點數試算.PUT3 * 點數試算左第二, 2)
