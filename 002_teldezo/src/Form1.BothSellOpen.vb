@@ -423,7 +423,7 @@ Partial Public Class Form1
             ' one in the side's direction, the range shrinks to the lower-bound strike alone.
             If 雙賣建倉下限點數RB AndAlso 雙賣建倉上限點數RB Then
                 If CP = "C" Then
-                    If 下限index < 上限index Then
+                    If 下限index >= 0 AndAlso 下限index < 上限index Then
                         上限index = 下限index
                     End If
                 ElseIf CP = "P" AndAlso 下限index > 上限index Then
