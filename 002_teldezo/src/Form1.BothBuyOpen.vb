@@ -152,7 +152,7 @@ Partial Public Class Form1
                 ' the upper bound is pulled onto the lower strike.
                 If 雙買建倉下限點數RB AndAlso 雙買建倉上限點數RB Then
                     If 雙買建倉方向 = "C" Then
-                        If 下限商品index < 上限商品index Then
+                        If 下限商品index >= 0 AndAlso 下限商品index < 上限商品index Then
                             上限商品index = 下限商品index '買權下單只能<=上限商品index
                         End If
                     ElseIf 雙買建倉方向 = "P" Then
@@ -195,7 +195,7 @@ Partial Public Class Form1
                                 ' "09800".
                                 Dim 目前價位 As String = Mid(下限商品代碼, 1, 3) & IIf(CDbl(選擇權履約價ArrayList(i)) < 10000, "0" & 選擇權履約價ArrayList(i).ToString, 選擇權履約價ArrayList(i).ToString) & Mid(下限商品代碼, 9, 2)
 
-                                If symbol(目前價位).MyOI > 0 Then
+                                If symbol.ContainsKey(目前價位) AndAlso symbol(目前價位).MyOI > 0 Then
                                     指定平倉內 = 目前價位
                                 End If
                             Next
@@ -203,7 +203,7 @@ Partial Public Class Form1
                             For i = 選擇權履約價ArrayList.Count - 1 To Math.Max(上限商品index, 下限商品index) + 1 Step -1
                                 Dim 目前價位 As String = Mid(下限商品代碼, 1, 3) & IIf(CDbl(選擇權履約價ArrayList(i)) < 10000, "0" & 選擇權履約價ArrayList(i).ToString, 選擇權履約價ArrayList(i).ToString) & Mid(下限商品代碼, 9, 2)
 
-                                If symbol(目前價位).MyOI > 0 Then
+                                If symbol.ContainsKey(目前價位) AndAlso symbol(目前價位).MyOI > 0 Then
                                     指定平倉內 = 目前價位
                                 End If
                             Next
