@@ -612,7 +612,9 @@ Partial Public Class Form1
                 ' is behind the local clock. The flag and the over60stop.txt file are written only
                 ' when the stop box was not already checked. The automatic release below therefore
                 ' undoes only a stop set here, never one checked by hand.
-                If CDate(ServerTime).AddMinutes(設定.停止下單分) < CDate(Now.ToString("HH:mm:ss")) Then
+                Dim 報價落後 As TimeSpan = CDate(Now.ToString("HH:mm:ss")) - CDate(ServerTime)
+                If 報價落後.TotalHours < -12 Then 報價落後 = 報價落後.Add(TimeSpan.FromDays(1))
+                If 報價落後.TotalMinutes > 設定.停止下單分 Then
                     If StopOrderCheckBox.Checked = False Then
                         盤中超過60秒沒收到報價 = True
                         System.IO.File.WriteAllText(mydocpath & "\conf\over60stop.txt", "True", System.Text.Encoding.UTF8)
@@ -638,7 +640,7 @@ Partial Public Class Form1
                 ' A restart needs this code's own stop to be active and no restart already
                 ' pending. The timer is stopped first so later ticks cannot repeat the restart.
                 ' The stop box is saved as unchecked to StopOrderCheck.txt before restarting.
-                If CDate(ServerTime).AddMinutes(設定.重啟程式分) < CDate(Now.ToString("HH:mm:ss")) Then
+                If 報價落後.TotalMinutes > 設定.重啟程式分 Then
                     If 盤中超過60秒沒收到報價 = True AndAlso ReStartTimer.Enabled = False Then
                         writeLog("超過" & 設定.重啟程式分 & "分鐘沒收到報價，程式重啟  ServerTime=" & ServerTime & "  收到報價時間=" & 收到報價時間, False)
                         Timer1.Stop()
