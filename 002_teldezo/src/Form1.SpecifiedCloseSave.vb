@@ -122,7 +122,7 @@ Partial Public Class Form1
 
             指定清倉3.定時啟動1 = 指定清倉3定時啟動1CheckBox.Checked : data &= 指定清倉3.定時啟動1 & ","
             指定清倉3.定時啟動2 = 指定清倉3定時啟動2CheckBox.Checked : data &= 指定清倉3.定時啟動2 & ","
-            指定清倉3.定時啟動3 = 指定清倉3定時啟動2CheckBox.Checked : data &= 指定清倉3.定時啟動3 & ","
+            指定清倉3.定時啟動3 = 指定清倉3定時啟動3CheckBox.Checked : data &= 指定清倉3.定時啟動3 & ","
             指定清倉3.預約時間1 = 指定清倉3預約時間1DateTimePicker.Value : data &= 指定清倉3.預約時間1 & ","
             指定清倉3.預約時間2 = 指定清倉3預約時間2DateTimePicker.Value : data &= 指定清倉3.預約時間2 & ","
             指定清倉3.預約時間3 = 指定清倉3預約時間3DateTimePicker.Value : data &= 指定清倉3.預約時間3 & ","
