@@ -135,7 +135,7 @@ Partial Public Class Form1
         Dim 不是刪單時段 As Boolean
 
         ' Cancelling only looks at orders that are shown in the order status grid.
-        If OrderStatusDataGridView.RowCount > 0 Then
+        If 花式下單刪單CheckBox.Checked AndAlso OrderStatusDataGridView.RowCount > 0 Then
             If TimeValue(Now.ToString("HH:mm:ss")) >= TimeValue("08:45:00") AndAlso TimeValue(Now.ToString("HH:mm:ss")) <= TimeValue("13:45:00") Then
                 是刪單時段 = True
                 不是刪單時段 = False
