@@ -35,8 +35,6 @@ Partial Public Class Form1
             虛擬單號 += 1
             Dim no As String = "test" & 虛擬單號.ToString("00000")
             委託回報(False, BS, qty, CP, Val(strike), price, RIF, symbol, source, no, "", "", "I", 0, Now.ToString("HHmmssfff"))
-            OrderNo_Dic(no).CP = CP
-            OrderNo_Dic(no).strike = Val(strike)
             ' Its row now, before SimTimer may fill it and take it out of OrderNo_Dic.
             ReLoadOrderStatus()
         End If

@@ -285,6 +285,9 @@ Partial Public Class Form1
             O.WebID = WebID
             O.CNT = CNT
             O.Source = Source
+            O.CP = CP
+            O.strike = strike
+            O.cancelQty = cancelQty
             OrderNo_Dic.Add(委託書號, O)
         End If
     End Sub
