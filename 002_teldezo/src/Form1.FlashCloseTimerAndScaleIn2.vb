@@ -311,6 +311,7 @@ Partial Public Class Form1
 
             '挑選庫存最少的
 
+            If 下限index >= 0 AndAlso 上限index >= 0 Then
             For i As Integer = 下限index To 上限index Step 下單方向
                ' Strikes under 10000 get a leading zero so the strike field stays five characters
                ' wide (9800 becomes 09800). This matches the Mid(…, 4, 5) reads elsewhere. Prefix
@@ -324,6 +325,7 @@ Partial Public Class Form1
                   If Symbol(s).MyOI < Symbol(最小庫存商品代碼).MyOI Then 最小庫存商品代碼 = s
                End If
             Next
+            End If
 
             If 最小庫存商品代碼 <> "" Then
                writeLog("加碼策略2 類雙賣建倉  下單Sell 最小庫存商品代碼=" & 最小庫存商品代碼 & "  口數=" & 加碼策略2.口數 & " CP=" & CP & " 價位=" & 加碼策略2.價位, True)
