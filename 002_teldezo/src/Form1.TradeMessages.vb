@@ -412,6 +412,7 @@ Partial Public Class Form1
                     更新在倉部位Sum()
                 ElseIf pt.Code = 0 Then
                     ' Code 0 with no rows means no open positions, so all counts are zeroed.
+                    實際帳務.我的部位DetailList.Clear()
                     For Each str_all As String In Symbol.Keys
                         Symbol(str_all).MyOI = 0     '重置
                         Symbol(str_all).MyOI_B = 0      '重置
