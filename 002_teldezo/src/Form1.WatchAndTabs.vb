@@ -75,10 +75,13 @@ Partial Public Class Form1
             End If
 
             If e.Index = tab.SelectedIndex Then
+                Dim oldFont As Font = font
                 font = New Font(font.FontFamily, font.Size, FontStyle.Bold)
+                If oldFont IsNot tab.Font Then oldFont.Dispose()
             End If
 
             g.DrawString(tabText, font, color, bounds, format)
+            If font IsNot tab.Font Then font.Dispose()
         End If
     End Sub
 
@@ -86,7 +89,7 @@ Partial Public Class Form1
     ''' All panels on every page are hidden first, then only the current page's panels are shown, so
     ''' exactly one page's panels stay visible.
     ''' </summary>
-    Private Sub TabControl2_TabIndexChanged(sender As Object, e As EventArgs) Handles TabControl2.TabIndexChanged
+    Private Sub TabControl2_TabIndexChanged(sender As Object, e As EventArgs) Handles TabControl2.SelectedIndexChanged
         For Each tp As TabPage In TabControl2.TabPages
             For Each ctrl As Control In tp.Controls
                 If TypeOf ctrl Is Panel Then
@@ -94,6 +97,7 @@ Partial Public Class Form1
                 End If
             Next
         Next
+        If TabControl2.SelectedTab Is Nothing Then Exit Sub
         For Each ctrl As Control In TabControl2.SelectedTab.Controls
             If TypeOf ctrl Is Panel Then
                 ctrl.Visible = True
