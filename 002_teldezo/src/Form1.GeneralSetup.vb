@@ -56,6 +56,7 @@ Partial Public Class Form1
         設定.發送庫存回報 = 設定庫存回報CheckBox.Checked
         s = s & 設定.發送庫存回報 & ","
 
+        設定策略名稱TextBox.Text = Replace(設定策略名稱TextBox.Text, ",", "，")
         設定.策略名稱 = 設定策略名稱TextBox.Text
         s = s & 設定.策略名稱 & ","
 
@@ -64,6 +65,7 @@ Partial Public Class Form1
         ' 發訊間距 is in minutes, so 5 gives 5 * 60 * 1000 = 300000 ms.
         TGSendTimer.Interval = 設定.發訊間距 * 60 * 1000
 
+        設定存圖路徑TextBox.Text = Replace(設定存圖路徑TextBox.Text, ",", "")
         設定.存圖路徑 = 設定存圖路徑TextBox.Text
         s = s & 設定.存圖路徑 & ","
 
