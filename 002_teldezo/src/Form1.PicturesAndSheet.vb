@@ -99,7 +99,7 @@ Partial Public Class Form1
 			If DateTime.Now.AddSeconds(-30) > 收到報價時間 Then Exit Sub
 			' Photos are sent only while a quote has arrived within the last 30 seconds; with
 			' staler quotes the method returns before opening the file.
-			Dim PhotoFileStream As IO.Stream = New IO.FileStream(PhotoUrl, FileMode.Open)
+			Dim PhotoFileStream As IO.Stream = New IO.MemoryStream(File.ReadAllBytes(PhotoUrl))
 			If TG_ChatId <> "" Then
 				TG2.SendPhoto(TG_ChatId, PhotoFileStream)
 			End If
