@@ -225,6 +225,7 @@ Partial Public Class Form1
         ' connection flag turns true. If it never does, Load never returns and LoadFinish stays
         ' False.
         Do
+            System.Windows.Forms.Application.DoEvents()
             Thread.Sleep(100)
         Loop Until 凱基報價連線成功
 
