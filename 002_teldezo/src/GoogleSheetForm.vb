@@ -43,6 +43,7 @@ Public Class GoogleSheetForm
             MsgBox("請輸入暱稱")
             Exit Sub
         End If
+        電腦名稱TextBox.Text = Replace(電腦名稱TextBox.Text, ",", "，")
         If 策略名稱TextBox.Text = "" Then
             MsgBox("請輸入身分證號末四碼")
             Exit Sub
