@@ -84,22 +84,23 @@ Module ModuleOP
 
 
     ''' <summary>
-    ''' Newton iteration on volatility, starting at sqrt(|ln(s/x) + R*T| * 2 / T). With s=110,
+    ''' Newton iteration on volatility, starting at sqrt(|ln(s/x) + R*T| * 2 / T), or 0.2 when that is 0. With s=110,
     ''' x=100, R=0 and T=0.5 the start is about 0.6175. It stops within 0.001 of cm or after 100
     ''' steps. Passing b=0 prices s as a futures price.
     ''' </summary>
     Function ISD(callputflag As String, s As Double, x As Double, T As Double, R As Double, cm As Double) As Double
         Dim SD As Double = Math.Sqrt(Math.Abs(Math.Log(s / x) + R * T) * 2 / T)
+        If SD = 0 Then SD = 0.2
         Dim Precision As Double = 0.001
 
         Dim cv As Double = GBlackScholes(callputflag, s, x, T, R, 0, SD)
-        Dim vega As Double = GVega(s, x, T, R, 0, SD)
+        Dim vega As Double = GVega(s, x, T, R, R, SD)
 
         Dim count As Integer = 0
         While Math.Abs(cm - cv) > Precision AndAlso count < 100
             SD -= (cv - cm) / vega
             cv = GBlackScholes(callputflag, s, x, T, R, 0, SD)
-            vega = GVega(s, x, T, R, 0, SD)
+            vega = GVega(s, x, T, R, R, SD)
             count += 1
         End While
 
