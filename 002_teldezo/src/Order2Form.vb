@@ -2,6 +2,10 @@ Public Class Order2Form
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         ' Each leg is seven comma fields ending in its code; a comma typed in any box shifts later
         ' fields.
+        If InStr(Strike1TextBox.Text & Price1TextBox.Text & Strike2TextBox.Text & Price2TextBox.Text, ",") > 0 Then
+            MsgBox("履約價及價格不可包含逗號")
+            Exit Sub
+        End If
         Dim cmd() As String = Split(Module1.BSOP_COMBO(
                       "" & BS1TextBox.Text & "," &
                       Qty1NumericUpDown.Value & "," &
@@ -23,39 +27,39 @@ Public Class Order2Form
         If TXOLabel.Text <> "" Then
             Dim s() As String = Split(TXOLabel.Text, "-")
             ' The label must hold "base-month"; without a "-", s(1) throws. IIf calls both
-            ' converters, and any CP other than exactly "C" takes the put letter.
-            code1TextBox.Text = s(0) & Strike1TextBox.Text & IIf(CP1TextBox.Text = "C", C月份數轉英(s(1)), P月份數轉英(s(1)))
+            ' converters, and any CP other than "C" (ignoring case and spaces) takes the put letter.
+            code1TextBox.Text = s(0) & Strike1TextBox.Text & IIf(CP1TextBox.Text.Trim().ToUpper() = "C", C月份數轉英(s(1)), P月份數轉英(s(1)))
         End If
     End Sub
 
     Private Sub Strike1TextBox_TextChanged(sender As Object, e As EventArgs) Handles Strike1TextBox.TextChanged
         If TXOLabel.Text <> "" Then
             Dim s() As String = Split(TXOLabel.Text, "-")
-            code1TextBox.Text = s(0) & Strike1TextBox.Text & IIf(CP1TextBox.Text = "C", C月份數轉英(s(1)), P月份數轉英(s(1)))
+            code1TextBox.Text = s(0) & Strike1TextBox.Text & IIf(CP1TextBox.Text.Trim().ToUpper() = "C", C月份數轉英(s(1)), P月份數轉英(s(1)))
         End If
     End Sub
 
     Private Sub CP2TextBox_TextChanged(sender As Object, e As EventArgs) Handles CP2TextBox.TextChanged
         If TXOLabel.Text <> "" Then
             Dim s() As String = Split(TXOLabel.Text, "-")
-            code2TextBox.Text = s(0) & Strike2TextBox.Text & IIf(CP2TextBox.Text = "C", C月份數轉英(s(1)), P月份數轉英(s(1)))
+            code2TextBox.Text = s(0) & Strike2TextBox.Text & IIf(CP2TextBox.Text.Trim().ToUpper() = "C", C月份數轉英(s(1)), P月份數轉英(s(1)))
         End If
     End Sub
 
     Private Sub Strike2TextBox_TextChanged(sender As Object, e As EventArgs) Handles Strike2TextBox.TextChanged
         If TXOLabel.Text <> "" Then
             Dim s() As String = Split(TXOLabel.Text, "-")
-            code2TextBox.Text = s(0) & Strike2TextBox.Text & IIf(CP2TextBox.Text = "C", C月份數轉英(s(1)), P月份數轉英(s(1)))
+            code2TextBox.Text = s(0) & Strike2TextBox.Text & IIf(CP2TextBox.Text.Trim().ToUpper() = "C", C月份數轉英(s(1)), P月份數轉英(s(1)))
         End If
     End Sub
 
     Private Sub Order2Form_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         If TXOLabel.Text <> "" Then
             Dim s() As String = Split(TXOLabel.Text, "-")
-            code1TextBox.Text = s(0) & Strike1TextBox.Text & IIf(CP1TextBox.Text = "C", C月份數轉英(s(1)), P月份數轉英(s(1)))
+            code1TextBox.Text = s(0) & Strike1TextBox.Text & IIf(CP1TextBox.Text.Trim().ToUpper() = "C", C月份數轉英(s(1)), P月份數轉英(s(1)))
             If TXOLabel.Text <> "" Then
                 s = Split(TXOLabel.Text, "-")
-                code2TextBox.Text = s(0) & Strike2TextBox.Text & IIf(CP2TextBox.Text = "C", C月份數轉英(s(1)), P月份數轉英(s(1)))
+                code2TextBox.Text = s(0) & Strike2TextBox.Text & IIf(CP2TextBox.Text.Trim().ToUpper() = "C", C月份數轉英(s(1)), P月份數轉英(s(1)))
             End If
         End If
     End Sub
