@@ -148,7 +148,8 @@ Public Class AccountsTests
     ''' <summary>
     ''' Real trading on the stand-in: orders filled there, then the program's cycle asks for the book
     ''' (1618/1616), shows it, offsets and combines through the broker, and the broker's equity (1626)
-    ''' shows the margin freed; 檢查部位 finds the program's counts agree with the broker's book.
+    ''' shows the margin freed; a book reply with nothing held leaves no legs; 檢查部位 finds the
+    ''' program's counts agree with the broker's book.
     ''' </summary>
     <Fact>
     Public Sub RealBookCombineSplitAndEquity()
@@ -189,6 +190,9 @@ Public Class AccountsTests
         Assert.Equal(2, 實際帳務.我的部位DetailList.Where(Function(p) p.組合單Bool).Count())
         ' Two sold lots less (the offset one and the strangle's second) at the stand-in's 38000 each.
         Assert.InRange(可動用() - before, 60000, 90000)
+        ' The book's reply once nothing is held (code 0, no rows) leaves no legs to combine.
+        Run(f, "tfcom_OnRcvMessage", com, New Package.P001618 With {.Code = 0, .Rows = 0})
+        Assert.Empty(實際帳務.我的部位DetailList)
 
         f.Text = ""
         Run(f, "Button52_Click")

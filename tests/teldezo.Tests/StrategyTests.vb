@@ -275,7 +275,8 @@ Public Class StrategyTests
     End Sub
 
     ''' <summary>
-    ''' C/P比值平衡法 (全階段): a call share below band 1 sells a call and buys a put.
+    ''' C/P比值平衡法 (全階段): a call share below band 1 sells a call and buys a put; with AI智能, a
+    ''' call share above it sells a put and buys a call, lots in the ratio of their counts.
     ''' </summary>
     <Fact>
     Public Sub CallPutRatioSellsCallsAndBuysPutsBelowTheBand()
@@ -288,12 +289,18 @@ Public Class StrategyTests
         f.CP比值平衡法參數Save("")
         StartupTests.Member(Of Object)(f, "CP比值平衡法").委託時間_不介於1 = Now.AddSeconds(-11)
         Assert.Equal({"CP比值平衡法_不介於1 S1 " & C(17200) & " @62 R", "CP比值平衡法_不介於1 B1 " & P(16900) & " @30 R"}, Placed(Sub() f.CP比值平衡法sub(0.3D, 100, 200)))
+        ' AI智能 above band 1: the 200 points to add to puts and take off calls split 1:3 between the
+        ' sold put (mid 59, 1 lot) and the bought call (mid 31, 5 lots).
+        Ctl("CP比值平衡法AI智能RadioButton", True, "CP比值平衡法AI智能下限NumericUpDown", 0.4, "CP比值平衡法AI智能上限NumericUpDown", 0.5, "CP比值平衡法不介於1口數bNumericUpDown", 3)
+        f.CP比值平衡法參數Save("")
+        StartupTests.Member(Of Object)(f, "CP比值平衡法").委託時間_不介於1 = Now.AddSeconds(-11)
+        Assert.Equal({"CP比值平衡法_不介於1 S1 " & P(17000) & " @58 R", "CP比值平衡法_不介於1 B5 " & C(17300) & " @32 R"}, Placed(Sub() f.CP比值平衡法sub(0.75D, 300, 100)))
     End Sub
 
     ''' <summary>
     ''' 雙賣建倉 (立即啟動): the side with fewer points sells its least-held strike between the bounds;
-    ''' its timer cancels the order once stale (in a session); 立即啟動 with the switch on turns the
-    ''' other strategies off.
+    ''' its timer cancels the order once stale (in a session); with one bound unresolved the other
+    ''' alone is used; 立即啟動 with the switch on turns the other strategies off.
     ''' </summary>
     <Fact>
     Public Sub BothSellOpenSellsTheLeastHeldAndCancelsAndClosesTheOthers()
@@ -315,6 +322,12 @@ Public Class StrategyTests
         Run("雙賣建倉Timer_Tick", Nothing, EventArgs.Empty)
         Dim t As TimeSpan = Now.TimeOfDay
         Assert.Equal(t >= New TimeSpan(8, 45, 0) AndAlso t <= New TimeSpan(13, 45, 0) OrElse t >= New TimeSpan(15, 0, 0) OrElse t <= New TimeSpan(5, 0, 0), Not orders.ContainsKey(no))
+
+        ' A lower bound above every bid leaves the upper bound alone, and its strike is sold.
+        Ctl("雙賣建倉下限點數NumericUpDown", 400)
+        f.雙賣建倉參數Save("")
+        state.委託時間 = Now.AddSeconds(-10)
+        Assert.Equal({"雙賣建倉 S2 " & C(17100) & " @110 R"}, Placed(Sub() f.雙賣建倉sub(100, 200)))
 
         Ctl("Call總點數管控總開關CheckBox", True)
         f.Call總點數參數Save("")
