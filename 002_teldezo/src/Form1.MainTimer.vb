@@ -418,8 +418,8 @@ Partial Public Class Form1
                 PutDelta總和 = PutDelta總和 + (Symbol(put代碼).Delta * pMyOI * -1)
                 putPoint總和 = putPoint總和 + (pMyOI * Symbol(put代碼).中價)
 
-                ShortPut總和 = ShortPut總和 + pMyOI_B
-                LongPut總和 = LongPut總和 + pMyOI_S
+                ShortPut總和 = ShortPut總和 + pMyOI_S
+                LongPut總和 = LongPut總和 + pMyOI_B
                 If pMyOI < 0 Then
 
                     LongPutQty = LongPutQty + Math.Abs(pMyOI)
@@ -748,10 +748,10 @@ Partial Public Class Form1
                     Else
 
                         If 保證金回收總開關 Then
-                            保證金回收sub(Math.Abs(ShortCall總和), Math.Abs(LongCall總和), Math.Abs(LongPut總和), Math.Abs(ShortPut總和))
+                            保證金回收sub(Math.Abs(ShortCall總和), Math.Abs(LongCall總和), Math.Abs(ShortPut總和), Math.Abs(LongPut總和))
                         End If
                         If 保證金回收2總開關 Then
-                            保證金回收2sub(Math.Abs(ShortCall總和), Math.Abs(LongCall總和), Math.Abs(LongPut總和), Math.Abs(ShortPut總和))
+                            保證金回收2sub(Math.Abs(ShortCall總和), Math.Abs(LongCall總和), Math.Abs(ShortPut總和), Math.Abs(LongPut總和))
                         End If
                         If Call總點數管控總開關 Then
                             Call總點數管控sub(callPoint總和)
