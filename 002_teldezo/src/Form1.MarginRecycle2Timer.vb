@@ -104,16 +104,16 @@ Partial Public Class Form1
 
 
             ' The first strategy's master switch follows the same rule with its own restart-mode
-            ' combo, but takes its pre-restart state from field 0 of this file.
+            ' combo; a preset, or 維持重啟前狀態, leaves it at its own applied state.
             If Not ori Then
-                保證金回收總開關CheckBox.Checked = False
+                保證金回收總開關CheckBox.Checked = 保證金回收總開關
             Else
                 If 保證金回收重啟總開關狀態ComboBox.Text = "不執行" Then
                     保證金回收總開關CheckBox.Checked = False
                 ElseIf 保證金回收重啟總開關狀態ComboBox.Text = "執行" Then
                     保證金回收總開關CheckBox.Checked = True
                 ElseIf 保證金回收重啟總開關狀態ComboBox.Text = "維持重啟前狀態" Then
-                    保證金回收總開關CheckBox.Checked = CBool(sArr(0))
+                    保證金回收總開關CheckBox.Checked = 保證金回收總開關
                 End If
             End If
 

@@ -30,7 +30,7 @@ Partial Public Class Form1
     Sub 穩步清倉參數Save(myname As String, Optional save As Boolean = False)
         writeLog("穩步清倉參數Save  myname=" & myname & "  save=" & save, False)
         ' Fields are joined in a fixed order with a trailing comma, and Load reads them back by
-        ' position as tokens 0 to 34. Adding, removing or moving a field here means changing every
+        ' position as tokens 0 to 36. Adding, removing or moving a field here means changing every
         ' index in Load to match. No value may contain a comma, because nothing is escaped.
         Dim data As String = ""
         穩步清倉總開關 = 穩步清倉總開關CheckBox.Checked
@@ -105,7 +105,9 @@ Partial Public Class Form1
         data &= 穩步清倉時間價值小於持續秒 & ","
 
         穩步清倉時間價值大於 = 穩步清倉時間價值大於CheckBox.Checked
+        data &= 穩步清倉時間價值大於 & ","
         穩步清倉時間價值小於 = 穩步清倉時間價值小於CheckBox.Checked
+        data &= 穩步清倉時間價值小於 & ","
         ' The logged data is the exact line written to the file.
         writeLog("穩步清倉參數Save data=" & data, False)
         ' The working file is always overwritten. A named copy is written only when save is True.
@@ -177,6 +179,8 @@ Partial Public Class Form1
                 穩步清倉時間價值小於值NumericUpDown.Value = token(32)
                 穩步清倉時間價值大於秒NumericUpDown.Value = CInt(token(33))
                 穩步清倉時間價值小於秒NumericUpDown.Value = CInt(token(34))
+                穩步清倉時間價值大於CheckBox.Checked = CBool(token(35))
+                穩步清倉時間價值小於CheckBox.Checked = CBool(token(36))
             Catch ex As Exception
                 ' The unreadable file is deleted so the next start does not fail on it again, and
                 ' the flag asks the program to close.

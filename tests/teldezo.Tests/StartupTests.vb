@@ -63,7 +63,8 @@ Public Class StartupTests
     ''' <summary>
     ''' The start-up behind the licence check (StartBehindCheck). The first start writes
     ''' every setup file with the screen defaults and shows the tabs 通用設定 sets; once every tab is
-    ''' set to show, a second start shows all of them and reads every file back unchanged.
+    ''' set to show, a second start shows all of them, reads every file back unchanged and keeps
+    ''' the applied switches.
     ''' </summary>
     <Fact>
     Public Sub StartupBehindTheCheckWritesAndReadsEveryConfFileAndShowsTheTabs()
@@ -92,6 +93,11 @@ Public Class StartupTests
         Next
         first.設定參數Save("", False)
         Assert.Equal(order, tabs.TabPages.Cast(Of TabPage)().Select(Function(p) p.Text).ToList())
+        ' 保證金回收 switched on (保證金回收2 off) and 穩步清倉's time-value trigger ticked, both applied.
+        Member(Of CheckBox)(first, "保證金回收總開關CheckBox").Checked = True
+        first.保證金回收參數Save("", False)
+        Member(Of CheckBox)(first, "穩步清倉時間價值大於CheckBox").Checked = True
+        first.穩步清倉參數Save("", False)
         Dim written = files.ToDictionary(Function(n) n, Function(n) File.ReadAllText(Path.Combine(Conf, n & ".txt")))
         first.Hide()
 
@@ -100,6 +106,8 @@ Public Class StartupTests
         For Each n In files
             Assert.Equal(written(n), File.ReadAllText(Path.Combine(Conf, n & ".txt")))
         Next
+        Assert.True(Member(Of CheckBox)(second, "保證金回收總開關CheckBox").Checked)
+        Assert.True(Member(Of CheckBox)(second, "穩步清倉時間價值大於CheckBox").Checked)
         second.Hide()
     End Sub
 
