@@ -193,7 +193,7 @@ Partial Public Class Form1
                                 ' code, then the strike padded to five digits, then characters 9
                                 ' and 10 of the lower-bound code. For example, strike 9800 becomes
                                 ' "09800".
-                                Dim 目前價位 As String = Mid(下限商品代碼, 1, 3) & IIf(CDbl(選擇權履約價ArrayList(i)) < 10000, "0" & 選擇權履約價ArrayList(i).ToString, 選擇權履約價ArrayList(i).ToString) & Mid(下限商品代碼, 9, 2)
+                                Dim 目前價位 As String = Mid(下限商品代碼, 1, 3) & IIf(CDbl(選擇權履約價ArrayList(i)) < 10000, "0" & CInt(選擇權履約價ArrayList(i)), 選擇權履約價ArrayList(i).ToString) & Mid(下限商品代碼, 9, 2)
 
                                 If symbol.ContainsKey(目前價位) AndAlso symbol(目前價位).MyOI > 0 Then
                                     指定平倉內 = 目前價位
@@ -201,7 +201,7 @@ Partial Public Class Form1
                             Next
                         ElseIf 雙買建倉方向 = "P" Then
                             For i = 選擇權履約價ArrayList.Count - 1 To Math.Max(上限商品index, 下限商品index) + 1 Step -1
-                                Dim 目前價位 As String = Mid(下限商品代碼, 1, 3) & IIf(CDbl(選擇權履約價ArrayList(i)) < 10000, "0" & 選擇權履約價ArrayList(i).ToString, 選擇權履約價ArrayList(i).ToString) & Mid(下限商品代碼, 9, 2)
+                                Dim 目前價位 As String = Mid(下限商品代碼, 1, 3) & IIf(CDbl(選擇權履約價ArrayList(i)) < 10000, "0" & CInt(選擇權履約價ArrayList(i)), 選擇權履約價ArrayList(i).ToString) & Mid(下限商品代碼, 9, 2)
 
                                 If symbol.ContainsKey(目前價位) AndAlso symbol(目前價位).MyOI > 0 Then
                                     指定平倉內 = 目前價位
@@ -228,7 +228,7 @@ Partial Public Class Form1
                         Dim 最大庫存買方向 As Integer = IIf(上限商品index >= 下限商品index, 1, -1)
                         Dim 最大庫存商品 As String = ""
                         For i = 下限商品index To 上限商品index Step 最大庫存買方向
-                            Dim 目前價位 As String = Mid(下限商品代碼, 1, 3) & IIf(CDbl(選擇權履約價ArrayList(i)) < 10000, "0" & 選擇權履約價ArrayList(i).ToString, 選擇權履約價ArrayList(i).ToString) & Mid(下限商品代碼, 9, 2)
+                            Dim 目前價位 As String = Mid(下限商品代碼, 1, 3) & IIf(CDbl(選擇權履約價ArrayList(i)) < 10000, "0" & CInt(選擇權履約價ArrayList(i)), 選擇權履約價ArrayList(i).ToString) & Mid(下限商品代碼, 9, 2)
 
                             If symbol.ContainsKey(目前價位) Then
                                 If 最大庫存商品 = "" Then 最大庫存商品 = 目前價位

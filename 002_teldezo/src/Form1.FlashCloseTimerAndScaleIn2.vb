@@ -316,7 +316,7 @@ Partial Public Class Form1
                ' Strikes under 10000 get a leading zero so the strike field stays five characters
                ' wide (9800 becomes 09800). This matches the Mid(…, 4, 5) reads elsewhere. Prefix
                ' and suffix are copied from the lower-bound code.
-               Dim s As String = Mid(下限商品代碼, 1, 3) & IIf(選擇權履約價ArrayList(i).ToString < 10000, "0" & 選擇權履約價ArrayList(i).ToString, 選擇權履約價ArrayList(i).ToString) & Mid(下限商品代碼, 9, 2)
+               Dim s As String = Mid(下限商品代碼, 1, 3) & IIf(選擇權履約價ArrayList(i).ToString < 10000, "0" & CInt(選擇權履約價ArrayList(i)), 選擇權履約價ArrayList(i).ToString) & Mid(下限商品代碼, 9, 2)
                If Symbol.ContainsKey(s) Then
 
                   If 最小庫存商品代碼 = "" Then 最小庫存商品代碼 = s

@@ -14,10 +14,10 @@ Public Class StrategyTests
     Shared ReadOnly PutBid As Double() = {10, 28, 58, 100, 160, 235, 320}
 
     ''' <summary>
-    ''' A chain of seven strikes 16800-17400, at the money at 17100 (index 3), asks 2 above the bids,
-    ''' 500 lots traded each, no positions (no saved book loaded).
+    ''' A chain of seven strikes 16800-17400 (less shift), at the money at 17100 (index 3), asks 2
+    ''' above the bids, 500 lots traded each, no positions (no saved book loaded).
     ''' </summary>
-    Shared Function Chain() As Form1
+    Shared Function Chain(Optional shift As Integer = 0) As Form1
         If f Is Nothing Then
             Dim conf As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "conf")
             Directory.CreateDirectory(Path.Combine(conf, "para"))
@@ -32,13 +32,14 @@ Public Class StrategyTests
         f.選擇權履約價ArrayList.Clear()
         Module1.Symbol.Clear()
         For i As Integer = 0 To Strikes.Length - 1
+            Dim strike As Integer = Strikes(i) - shift
             Dim row = grid.Rows(grid.Rows.Add())
-            row.Cells("履約價").Value = Strikes(i).ToString("00000")
-            row.Cells("代碼_C").Value = C(Strikes(i))
-            row.Cells("代碼_P").Value = P(Strikes(i))
-            f.選擇權履約價ArrayList.Add(Strikes(i).ToString("00000"))
-            Module1.Symbol(C(Strikes(i))) = New myFuturesItems With {.代碼 = C(Strikes(i)), .買價 = CallBid(i), .賣價 = CallBid(i) + 2, .中價 = CallBid(i) + 1, .成交量 = 500}
-            Module1.Symbol(P(Strikes(i))) = New myFuturesItems With {.代碼 = P(Strikes(i)), .買價 = PutBid(i), .賣價 = PutBid(i) + 2, .中價 = PutBid(i) + 1, .成交量 = 500}
+            row.Cells("履約價").Value = strike.ToString("00000")
+            row.Cells("代碼_C").Value = C(strike)
+            row.Cells("代碼_P").Value = P(strike)
+            f.選擇權履約價ArrayList.Add(strike.ToString("00000"))
+            Module1.Symbol(C(strike)) = New myFuturesItems With {.代碼 = C(strike), .買價 = CallBid(i), .賣價 = CallBid(i) + 2, .中價 = CallBid(i) + 1, .成交量 = 500}
+            Module1.Symbol(P(strike)) = New myFuturesItems With {.代碼 = P(strike), .買價 = PutBid(i), .賣價 = PutBid(i) + 2, .中價 = PutBid(i) + 1, .成交量 = 500}
         Next
         f.價平履約價index = 3
         Return f
@@ -94,8 +95,8 @@ Public Class StrategyTests
     ''' <summary>
     ''' The chain in simulated trading with 5,000,000 free in the simulated account.
     ''' </summary>
-    Shared Function Sim() As Form1
-        Chain()
+    Shared Function Sim(Optional shift As Integer = 0) As Form1
+        Chain(shift)
         StartupTests.Member(Of CheckBox)(f, "SimOrderCheckBox").Checked = True
         f.虛擬checkbox = True
         Module2.虛擬帳務.可動用金額 = 5000000
@@ -352,6 +353,11 @@ Public Class StrategyTests
         Hold(C(17200), 3)
         StartupTests.Member(Of Object)(f, "雙買建倉").委託時間 = Now.AddSeconds(-10)
         Assert.Equal({"雙買建倉 B1 " & C(17200) & " @64 R"}, Placed(Sub() f.雙買建倉sub(200, 100)))
+        ' Strikes below 10000 keep their five-character codes.
+        Sim(10000)
+        Hold(C(7200), 3)
+        StartupTests.Member(Of Object)(f, "雙買建倉").委託時間 = Now.AddSeconds(-10)
+        Assert.Equal({"雙買建倉 B1 " & C(7200) & " @64 R"}, Placed(Sub() f.雙買建倉sub(200, 100)))
         Ctl("雙買建倉立即啟動CheckBox", False)
     End Sub
 
@@ -474,6 +480,10 @@ Public Class StrategyTests
         f.加碼策略2參數Save("")
         f.減碼策略2參數Save("")
         Assert.Equal({"加碼策略2 S1 " & C(17300) & " @30 R"}, Placed(Sub() f.加碼策略2sub(100, 200)))
+        Sim(10000)
+        StartupTests.Member(Of Object)(f, "加碼策略2").委託時間 = Now.AddSeconds(-10)
+        Assert.Equal({"加碼策略2 S1 " & C(7300) & " @30 R"}, Placed(Sub() f.加碼策略2sub(100, 200)))
+        Sim()
         Hold(C(17000), 2)
         Assert.Equal({"減碼策略2 B1 " & C(17000) & " @172 R"}, Placed(Sub() f.減碼策略2sub(200, 100)))
     End Sub
