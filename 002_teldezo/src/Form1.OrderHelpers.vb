@@ -9,28 +9,30 @@ Partial Public Class Form1
 
     Private Sub RunOrderOnSelectedContract(orderStr As String)
         Dim orderThread As New Thread(Sub()
-                                          If IO.File.Exists(mydocpath & "\conf\selectContract.txt") Then
-                                              Dim savedContract As String = IO.File.ReadAllText(mydocpath & "\conf\selectContract.txt", Encoding.UTF8)
-                                              If ContractComboBox.Items.Contains(savedContract) Then
-                                                  ContractComboBox.Text = savedContract
-                                              Else
-                                                  ' ContractComboBox must hold at least one item, or
-                                                  ' setting index 0 fails.
-                                                  ContractComboBox.SelectedIndex = 0
-                                                  writeLog("原本選擇的契約：" & savedContract & " 已經不在" & vbCrLf & "改為最近一週契約：" & ContractComboBox.Items(0).ToString, False)
-                                                  ' The fallback is written back, so later runs start
-                                                  ' from the nearest contract instead of the missing
-                                                  ' one.
-                                                  IO.File.WriteAllText(mydocpath & "\conf\selectContract.txt", ContractComboBox.Items(0).ToString, Encoding.UTF8)
-                                              End If
-                                          Else
-                                              ' With no saved file, the first item is used and
-                                              ' nothing is written.
-                                              ContractComboBox.SelectedIndex = 0
-                                          End If
-                                          選擇的契約 = ContractComboBox.Text
+                                          Me.Invoke(Sub()
+                                                        If IO.File.Exists(mydocpath & "\conf\selectContract.txt") Then
+                                                            Dim savedContract As String = IO.File.ReadAllText(mydocpath & "\conf\selectContract.txt", Encoding.UTF8)
+                                                            If ContractComboBox.Items.Contains(savedContract) Then
+                                                                ContractComboBox.Text = savedContract
+                                                            Else
+                                                                ' ContractComboBox must hold at least one item, or
+                                                                ' setting index 0 fails.
+                                                                ContractComboBox.SelectedIndex = 0
+                                                                writeLog("原本選擇的契約：" & savedContract & " 已經不在" & vbCrLf & "改為最近一週契約：" & ContractComboBox.Items(0).ToString, False)
+                                                                ' The fallback is written back, so later runs start
+                                                                ' from the nearest contract instead of the missing
+                                                                ' one.
+                                                                IO.File.WriteAllText(mydocpath & "\conf\selectContract.txt", ContractComboBox.Items(0).ToString, Encoding.UTF8)
+                                                            End If
+                                                        Else
+                                                            ' With no saved file, the first item is used and
+                                                            ' nothing is written.
+                                                            ContractComboBox.SelectedIndex = 0
+                                                        End If
+                                                        選擇的契約 = ContractComboBox.Text
+                                                    End Sub)
                                           writeLog("選擇的契約 = " & 選擇的契約, False)
-                                          DosubOPOrder(orderStr, ContractComboBox.Text)
+                                          DosubOPOrder(orderStr, 選擇的契約)
                                       End Sub)
         orderThread.Start()
     End Sub
